@@ -11,6 +11,6 @@ dotnet build Suite.slnx
 runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 status=0
 for tests in */tests/bin/Debug/net48/*.Tests.dll; do
-  (cd "$(dirname "$tests")" && xvfb-run -a mono "$runner" "$(basename "$tests")" -parallel none) || status=1
+  (cd "$(dirname "$tests")" && xvfb-run -a mono "$runner" "$(basename "$tests")" -parallel none -noshadow) || status=1
 done
 exit $status

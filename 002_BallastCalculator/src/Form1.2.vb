@@ -484,14 +484,16 @@ Partial Friend Class Form1
     'number text filter: a comma is replaced by a dot; a last character that is neither a number nor a dot is removed
     Private Sub TextFilter(ByVal tmpBox As TextBox)
         Try
+            ' An empty box is accepted as it is (Replace would give Nothing, and writing that back
+            ' raises TextChanged again under Mono).
+            If tmpBox.Text = "" Then Exit Sub
             ' Commas become dots, so "1,5" turns into "1.5"; Val stops at a comma and would
             ' otherwise read only 1.
             tmpBox.Text = Replace(tmpBox.Text, ",", ".")
             ' The caret is moved to the end so typing continues after the rewritten text.
             tmpBox.SelectionStart = Len(tmpBox.Text)
             ' Only the last character is checked. "12a" loses its "a", but pasted "1a2" ends in a
-            ' digit and is kept. A trailing minus is removed too. Empty text fails this test and
-            ' is skipped by the length check below.
+            ' digit and is kept. A trailing minus is removed too.
             If IsNumeric(Microsoft.VisualBasic.Right(tmpBox.Text, 1)) Or Microsoft.VisualBasic.Right(tmpBox.Text, 1) = "." Then Exit Sub
             If Len(tmpBox.Text) > 0 Then
                 ' Shortening the text raises the box's TextChanged again, so the calling handler

@@ -48,10 +48,6 @@ Public Class FormAboutTests
         f.Close()
     End Sub
 
-    Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
-        c.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
     <Fact>
     Public Sub HoverStopsTheTimerAndLeavingRestartsIt()
         Dim f = OpenAbout()

@@ -1,0 +1,23 @@
+' Test helpers shared by the parts' tests: raise a control's event as the user's action does, and
+' the folder from which the suite's programs read the motor and drive catalogues.
+Imports System.Reflection
+
+Public Module Gui
+
+    Public ReadOnly CatalogueFolder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "ZalrovexDimToolsSuite10")
+
+    Public Sub Raise(target As Control, onEvent As String, e As EventArgs)
+        target.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>Runs a job while the catalogue folder is moved away (as on a machine without it).</summary>
+    Public Sub WithoutCatalogues(job As Action)
+        IO.Directory.Move(CatalogueFolder, CatalogueFolder & ".away")
+        Try
+            job()
+        Finally
+            IO.Directory.Move(CatalogueFolder & ".away", CatalogueFolder)
+        End Try
+    End Sub
+
+End Module
