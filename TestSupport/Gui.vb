@@ -20,4 +20,16 @@ Public Module Gui
         End Try
     End Sub
 
+    ''' <summary>Runs a job while a catalogue file holds the given text instead of the shipped one.</summary>
+    Public Sub WithCatalogueText(fileName As String, text As String, job As Action)
+        Dim shipped = IO.Path.Combine(CatalogueFolder, fileName)
+        Dim kept = IO.File.ReadAllText(shipped)
+        IO.File.WriteAllText(shipped, text)
+        Try
+            job()
+        Finally
+            IO.File.WriteAllText(shipped, kept)
+        End Try
+    End Sub
+
 End Module

@@ -103,60 +103,60 @@ Partial Class Form1
                 My.Computer.Clipboard.SetText("NORTHWIND ENGINEERING motor data viewer" _
                                              & vbCr & "Librairie: " & LblMotList.Text & vbCr _
                                              & "Dimensions with resolver and straight or angles connectors towards rear!" & vbCr _
-                                             & LblTypeMot.Text & " " & RtfMot1.Lines(0) & vbCr _
-                                             & LblFlangeMot.Text & " " & RtfMot1.Lines(1) & vbCr _
-                                             & LblLenghtMot.Text & " " & RtfMot1.Lines(2) & vbCr _
-                                             & LblLenghtBrMot.Text & " " & RtfMot1.Lines(3) & vbCr _
-                                             & LblJmot.Text & " " & RtfMot1.Lines(4) & vbCr _
-                                             & LblNomPowMot.Text & " " & RtfMot1.Lines(5) & vbCr _
-                                             & LblNomSpdMot.Text & " " & RtfMot1.Lines(6) & vbCr _
-                                             & LblMaxSpdMot.Text & " " & RtfMot1.Lines(7) & vbCr _
-                                             & LblVoltNomSpdMot.Text & " " & RtfMot1.Lines(8) & vbCr _
-                                             & LblVoltMaxSpdMot.Text & " " & RtfMot1.Lines(9) & vbCr _
-                                             & LblEmfMot.Text & " " & RtfMot1.Lines(10) & vbCr _
-                                             & LblEmfMotV.Text & " " & RtfMot1.Lines(11) & vbCr _
-                                             & LblKtMot.Text & " " & RtfMot1.Lines(12) & vbCr _
-                                             & LblMstallMot.Text & " " & RtfMot1.Lines(13) & vbCr _
-                                             & LblMnomMot.Text & " " & RtfMot1.Lines(14) & vbCr _
-                                             & LblMmaxMot.Text & " " & RtfMot1.Lines(15) & vbCr _
-                                             & LblIstallMot.Text & " " & RtfMot1.Lines(16) & vbCr _
-                                             & LblInomMot.Text & " " & RtfMot1.Lines(17) & vbCr _
-                                             & LblImaxMot.Text & " " & RtfMot1.Lines(18) & vbCr _
-                                             & LblPoleMot.Text & " " & RtfMot1.Lines(19) & vbCr _
-                                             & LblRmot.Text & " " & RtfMot1.Lines(20) & vbCr _
-                                             & LblLmot.Text & " " & RtfMot1.Lines(21) & vbCr _
-                                             & LblTeMot.Text & " " & RtfMot1.Lines(22) & vbCr _
-                                             & LblMecMot.Text & " " & RtfMot1.Lines(23) & vbCr _
+                                             & LblTypeMot.Text & " " & RtfMot1.Lines(1) & vbCr _
+                                             & LblFlangeMot.Text & " " & RtfMot1.Lines(2) & vbCr _
+                                             & LblLenghtMot.Text & " " & RtfMot1.Lines(3) & vbCr _
+                                             & LblLenghtBrMot.Text & " " & RtfMot1.Lines(4) & vbCr _
+                                             & LblJmot.Text & " " & RtfMot1.Lines(5) & vbCr _
+                                             & LblNomPowMot.Text & " " & RtfMot1.Lines(6) & vbCr _
+                                             & LblNomSpdMot.Text & " " & RtfMot1.Lines(7) & vbCr _
+                                             & LblMaxSpdMot.Text & " " & RtfMot1.Lines(8) & vbCr _
+                                             & LblVoltNomSpdMot.Text & " " & RtfMot1.Lines(9) & vbCr _
+                                             & LblVoltMaxSpdMot.Text & " " & RtfMot1.Lines(10) & vbCr _
+                                             & LblEmfMot.Text & " " & RtfMot1.Lines(11) & vbCr _
+                                             & LblEmfMotV.Text & " " & RtfMot1.Lines(12) & vbCr _
+                                             & LblKtMot.Text & " " & RtfMot1.Lines(13) & vbCr _
+                                             & LblMstallMot.Text & " " & RtfMot1.Lines(14) & vbCr _
+                                             & LblMnomMot.Text & " " & RtfMot1.Lines(15) & vbCr _
+                                             & LblMmaxMot.Text & " " & RtfMot1.Lines(16) & vbCr _
+                                             & LblIstallMot.Text & " " & RtfMot1.Lines(17) & vbCr _
+                                             & LblInomMot.Text & " " & RtfMot1.Lines(18) & vbCr _
+                                             & LblImaxMot.Text & " " & RtfMot1.Lines(19) & vbCr _
+                                             & LblPoleMot.Text & " " & RtfMot1.Lines(20) & vbCr _
+                                             & LblRmot.Text & " " & RtfMot1.Lines(21) & vbCr _
+                                             & LblLmot.Text & " " & RtfMot1.Lines(22) & vbCr _
+                                             & LblTeMot.Text & " " & RtfMot1.Lines(23) & vbCr _
+                                             & LblMecMot.Text & " " & RtfMot1.Lines(24) & vbCr _
                                              & "Copyrights © NORTHWIND ENGINEERING")
             Case Else ' two motors comparator
                 My.Computer.Clipboard.SetText("NORTHWIND ENGINEERING motor data comparator" _
                                              & vbCr & "Librairie: " & LblMotList.Text & vbCr _
-                                              & RtfMot1.Lines(0) & " - " & RtfMot2.Lines(0) & " data comparison" & vbCr _
+                                              & RtfMot1.Lines(1) & " - " & RtfMot2.Lines(1) & " data comparison" & vbCr _
                                              & "Dimensions with resolver and straight or angles connectors towards rear!" & vbCr _
-                                             & LblTypeMot.Text & " " & RtfMot1.Lines(0) & " / " & RtfMot2.Lines(0) & " / " & RtfMotPerCent.Lines(0) & vbCr _
-                                             & LblFlangeMot.Text & " " & RtfMot1.Lines(1) & " / " & RtfMot2.Lines(1) & " / " & RtfMotPerCent.Lines(1) & vbCr _
-                                             & LblLenghtMot.Text & " " & RtfMot1.Lines(2) & " / " & RtfMot2.Lines(2) & " / " & RtfMotPerCent.Lines(2) & vbCr _
-                                             & LblLenghtBrMot.Text & " " & RtfMot1.Lines(3) & " / " & RtfMot2.Lines(3) & " / " & RtfMotPerCent.Lines(3) & vbCr _
-                                             & LblJmot.Text & " " & RtfMot1.Lines(4) & " / " & RtfMot2.Lines(4) & " / " & RtfMotPerCent.Lines(4) & vbCr _
-                                             & LblNomPowMot.Text & " " & RtfMot1.Lines(5) & " / " & RtfMot2.Lines(5) & " / " & RtfMotPerCent.Lines(5) & vbCr _
-                                             & LblNomSpdMot.Text & " " & RtfMot1.Lines(6) & " / " & RtfMot2.Lines(6) & " / " & RtfMotPerCent.Lines(6) & vbCr _
-                                             & LblMaxSpdMot.Text & " " & RtfMot1.Lines(7) & " / " & RtfMot2.Lines(7) & " / " & RtfMotPerCent.Lines(7) & vbCr _
-                                             & LblVoltNomSpdMot.Text & " " & RtfMot1.Lines(8) & " / " & RtfMot2.Lines(8) & " / " & RtfMotPerCent.Lines(8) & vbCr _
-                                             & LblVoltMaxSpdMot.Text & " " & RtfMot1.Lines(9) & " / " & RtfMot2.Lines(9) & " / " & RtfMotPerCent.Lines(9) & vbCr _
-                                             & LblEmfMot.Text & " " & RtfMot1.Lines(10) & " / " & RtfMot2.Lines(10) & " / " & RtfMotPerCent.Lines(10) & vbCr _
-                                             & LblEmfMotV.Text & " " & RtfMot1.Lines(11) & " / " & RtfMot2.Lines(11) & " / " & RtfMotPerCent.Lines(11) & vbCr _
-                                             & LblKtMot.Text & " " & RtfMot1.Lines(12) & " / " & RtfMot2.Lines(12) & " / " & RtfMotPerCent.Lines(12) & vbCr _
-                                             & LblMstallMot.Text & " " & RtfMot1.Lines(13) & " / " & RtfMot2.Lines(13) & " / " & RtfMotPerCent.Lines(13) & vbCr _
-                                             & LblMnomMot.Text & " " & RtfMot1.Lines(14) & " / " & RtfMot2.Lines(14) & " / " & RtfMotPerCent.Lines(14) & vbCr _
-                                             & LblMmaxMot.Text & " " & RtfMot1.Lines(15) & " / " & RtfMot2.Lines(15) & " / " & RtfMotPerCent.Lines(15) & vbCr _
-                                             & LblIstallMot.Text & " " & RtfMot1.Lines(16) & " / " & RtfMot2.Lines(16) & " / " & RtfMotPerCent.Lines(16) & vbCr _
-                                             & LblInomMot.Text & " " & RtfMot1.Lines(17) & " / " & RtfMot2.Lines(17) & " / " & RtfMotPerCent.Lines(17) & vbCr _
-                                             & LblImaxMot.Text & " " & RtfMot1.Lines(18) & " / " & RtfMot2.Lines(18) & " / " & RtfMotPerCent.Lines(18) & vbCr _
-                                             & LblPoleMot.Text & " " & RtfMot1.Lines(19) & " / " & RtfMot2.Lines(19) & " / " & RtfMotPerCent.Lines(19) & vbCr _
-                                             & LblRmot.Text & " " & RtfMot1.Lines(20) & " / " & RtfMot2.Lines(20) & " / " & RtfMotPerCent.Lines(20) & vbCr _
-                                             & LblLmot.Text & " " & RtfMot1.Lines(21) & " / " & RtfMot2.Lines(21) & " / " & RtfMotPerCent.Lines(21) & vbCr _
-                                             & LblTeMot.Text & " " & RtfMot1.Lines(22) & " / " & RtfMot2.Lines(22) & " / " & RtfMotPerCent.Lines(22) & vbCr _
-                                             & LblMecMot.Text & " " & RtfMot1.Lines(23) & " / " & RtfMot2.Lines(23) & " / " & RtfMotPerCent.Lines(23) & vbCr _
+                                             & LblTypeMot.Text & " " & RtfMot1.Lines(1) & " / " & RtfMot2.Lines(1) & " / " & RtfMotPerCent.Lines(0) & vbCr _
+                                             & LblFlangeMot.Text & " " & RtfMot1.Lines(2) & " / " & RtfMot2.Lines(2) & " / " & RtfMotPerCent.Lines(1) & vbCr _
+                                             & LblLenghtMot.Text & " " & RtfMot1.Lines(3) & " / " & RtfMot2.Lines(3) & " / " & RtfMotPerCent.Lines(2) & vbCr _
+                                             & LblLenghtBrMot.Text & " " & RtfMot1.Lines(4) & " / " & RtfMot2.Lines(4) & " / " & RtfMotPerCent.Lines(3) & vbCr _
+                                             & LblJmot.Text & " " & RtfMot1.Lines(5) & " / " & RtfMot2.Lines(5) & " / " & RtfMotPerCent.Lines(4) & vbCr _
+                                             & LblNomPowMot.Text & " " & RtfMot1.Lines(6) & " / " & RtfMot2.Lines(6) & " / " & RtfMotPerCent.Lines(5) & vbCr _
+                                             & LblNomSpdMot.Text & " " & RtfMot1.Lines(7) & " / " & RtfMot2.Lines(7) & " / " & RtfMotPerCent.Lines(6) & vbCr _
+                                             & LblMaxSpdMot.Text & " " & RtfMot1.Lines(8) & " / " & RtfMot2.Lines(8) & " / " & RtfMotPerCent.Lines(7) & vbCr _
+                                             & LblVoltNomSpdMot.Text & " " & RtfMot1.Lines(9) & " / " & RtfMot2.Lines(9) & " / " & RtfMotPerCent.Lines(8) & vbCr _
+                                             & LblVoltMaxSpdMot.Text & " " & RtfMot1.Lines(10) & " / " & RtfMot2.Lines(10) & " / " & RtfMotPerCent.Lines(9) & vbCr _
+                                             & LblEmfMot.Text & " " & RtfMot1.Lines(11) & " / " & RtfMot2.Lines(11) & " / " & RtfMotPerCent.Lines(10) & vbCr _
+                                             & LblEmfMotV.Text & " " & RtfMot1.Lines(12) & " / " & RtfMot2.Lines(12) & " / " & RtfMotPerCent.Lines(11) & vbCr _
+                                             & LblKtMot.Text & " " & RtfMot1.Lines(13) & " / " & RtfMot2.Lines(13) & " / " & RtfMotPerCent.Lines(12) & vbCr _
+                                             & LblMstallMot.Text & " " & RtfMot1.Lines(14) & " / " & RtfMot2.Lines(14) & " / " & RtfMotPerCent.Lines(13) & vbCr _
+                                             & LblMnomMot.Text & " " & RtfMot1.Lines(15) & " / " & RtfMot2.Lines(15) & " / " & RtfMotPerCent.Lines(14) & vbCr _
+                                             & LblMmaxMot.Text & " " & RtfMot1.Lines(16) & " / " & RtfMot2.Lines(16) & " / " & RtfMotPerCent.Lines(15) & vbCr _
+                                             & LblIstallMot.Text & " " & RtfMot1.Lines(17) & " / " & RtfMot2.Lines(17) & " / " & RtfMotPerCent.Lines(16) & vbCr _
+                                             & LblInomMot.Text & " " & RtfMot1.Lines(18) & " / " & RtfMot2.Lines(18) & " / " & RtfMotPerCent.Lines(17) & vbCr _
+                                             & LblImaxMot.Text & " " & RtfMot1.Lines(19) & " / " & RtfMot2.Lines(19) & " / " & RtfMotPerCent.Lines(18) & vbCr _
+                                             & LblPoleMot.Text & " " & RtfMot1.Lines(20) & " / " & RtfMot2.Lines(20) & " / " & RtfMotPerCent.Lines(19) & vbCr _
+                                             & LblRmot.Text & " " & RtfMot1.Lines(21) & " / " & RtfMot2.Lines(21) & " / " & RtfMotPerCent.Lines(20) & vbCr _
+                                             & LblLmot.Text & " " & RtfMot1.Lines(22) & " / " & RtfMot2.Lines(22) & " / " & RtfMotPerCent.Lines(21) & vbCr _
+                                             & LblTeMot.Text & " " & RtfMot1.Lines(23) & " / " & RtfMot2.Lines(23) & " / " & RtfMotPerCent.Lines(22) & vbCr _
+                                             & LblMecMot.Text & " " & RtfMot1.Lines(24) & " / " & RtfMot2.Lines(24) & " / " & RtfMotPerCent.Lines(23) & vbCr _
                                              & "Copyrights © NORTHWIND ENGINEERING")
 
         End Select

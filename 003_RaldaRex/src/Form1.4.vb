@@ -21,7 +21,7 @@ Partial Friend Class Form1
             Using SaveDAF As New SaveFileDialog
                 With SaveDAF
                     .Title = "Export to CSV"
-                    .FileName = RtfMot1.Lines(0) & " - " & RtfMot2.Lines(0)
+                    .FileName = RtfMot1.Lines(1) & " - " & RtfMot2.Lines(1)
                     .Filter = "CSV file (*.csv)|*.csv"
                     ' OverwritePrompt has the dialog confirm replacing an existing file. This
                     ' matters because OpenMode.Output below truncates whatever file is chosen.
@@ -36,35 +36,35 @@ Partial Friend Class Form1
                         ' each one as a single-cell row above the semicolon-separated table.
                         PrintLine(1, "Contoso Engineering motor data comparator")
                         PrintLine(1, "Librairie: " & LblMotList.Text)
-                        PrintLine(1, RtfMot1.Lines(0) & " - " & RtfMot2.Lines(0) & " data comparison")
+                        PrintLine(1, RtfMot1.Lines(1) & " - " & RtfMot2.Lines(1) & " data comparison")
                         PrintLine(1, "Dimensions with resolver and straight or angles connectors towards rear!")
-                        ' Each table row is label;motor 1;motor 2;percent, all taken at the same
-                        ' line index. All three rich text boxes therefore need at least 24 lines,
-                        ' in the same order as these labels.
-                        PrintLine(1, LblTypeMot.Text & ";" & RtfMot1.Lines(0) & ";" & RtfMot2.Lines(0) & ";" & RtfMotPerCent.Lines(0))
-                        PrintLine(1, LblFlangeMot.Text & ";" & RtfMot1.Lines(1) & ";" & RtfMot2.Lines(1) & ";" & RtfMotPerCent.Lines(1))
-                        PrintLine(1, LblLenghtMot.Text & ";" & RtfMot1.Lines(2) & ";" & RtfMot2.Lines(2) & ";" & RtfMotPerCent.Lines(2))
-                        PrintLine(1, LblLenghtBrMot.Text & ";" & RtfMot1.Lines(3) & ";" & RtfMot2.Lines(3) & ";" & RtfMotPerCent.Lines(3))
-                        PrintLine(1, LblJmot.Text & ";" & RtfMot1.Lines(4) & ";" & RtfMot2.Lines(4) & ";" & RtfMotPerCent.Lines(4))
-                        PrintLine(1, LblNomPowMot.Text & ";" & RtfMot1.Lines(5) & ";" & RtfMot2.Lines(5) & ";" & RtfMotPerCent.Lines(5))
-                        PrintLine(1, LblNomSpdMot.Text & ";" & RtfMot1.Lines(6) & ";" & RtfMot2.Lines(6) & ";" & RtfMotPerCent.Lines(6))
-                        PrintLine(1, LblMaxSpdMot.Text & ";" & RtfMot1.Lines(7) & ";" & RtfMot2.Lines(7) & ";" & RtfMotPerCent.Lines(7))
-                        PrintLine(1, LblVoltNomSpdMot.Text & ";" & RtfMot1.Lines(8) & ";" & RtfMot2.Lines(8) & ";" & RtfMotPerCent.Lines(8))
-                        PrintLine(1, LblVoltMaxSpdMot.Text & ";" & RtfMot1.Lines(9) & ";" & RtfMot2.Lines(9) & ";" & RtfMotPerCent.Lines(9))
-                        PrintLine(1, LblEmfMot.Text & ";" & RtfMot1.Lines(10) & ";" & RtfMot2.Lines(10) & ";" & RtfMotPerCent.Lines(10))
-                        PrintLine(1, LblEmfMotV.Text & ";" & RtfMot1.Lines(11) & ";" & RtfMot2.Lines(11) & ";" & RtfMotPerCent.Lines(11))
-                        PrintLine(1, LblKtMot.Text & ";" & RtfMot1.Lines(12) & ";" & RtfMot2.Lines(12) & ";" & RtfMotPerCent.Lines(12))
-                        PrintLine(1, LblMstallMot.Text & ";" & RtfMot1.Lines(13) & ";" & RtfMot2.Lines(13) & ";" & RtfMotPerCent.Lines(13))
-                        PrintLine(1, LblMnomMot.Text & ";" & RtfMot1.Lines(14) & ";" & RtfMot2.Lines(14) & ";" & RtfMotPerCent.Lines(14))
-                        PrintLine(1, LblMmaxMot.Text & ";" & RtfMot1.Lines(15) & ";" & RtfMot2.Lines(15) & ";" & RtfMotPerCent.Lines(15))
-                        PrintLine(1, LblIstallMot.Text & ";" & RtfMot1.Lines(16) & ";" & RtfMot2.Lines(16) & ";" & RtfMotPerCent.Lines(16))
-                        PrintLine(1, LblInomMot.Text & ";" & RtfMot1.Lines(17) & ";" & RtfMot2.Lines(17) & ";" & RtfMotPerCent.Lines(17))
-                        PrintLine(1, LblImaxMot.Text & ";" & RtfMot1.Lines(18) & ";" & RtfMot2.Lines(18) & ";" & RtfMotPerCent.Lines(18))
-                        PrintLine(1, LblPoleMot.Text & ";" & RtfMot1.Lines(19) & ";" & RtfMot2.Lines(19) & ";" & RtfMotPerCent.Lines(19))
-                        PrintLine(1, LblRmot.Text & ";" & RtfMot1.Lines(20) & ";" & RtfMot2.Lines(20) & ";" & RtfMotPerCent.Lines(20))
-                        PrintLine(1, LblLmot.Text & ";" & RtfMot1.Lines(21) & ";" & RtfMot2.Lines(21) & ";" & RtfMotPerCent.Lines(21))
-                        PrintLine(1, LblTeMot.Text & ";" & RtfMot1.Lines(22) & ";" & RtfMot2.Lines(22) & ";" & RtfMotPerCent.Lines(22))
-                        PrintLine(1, LblMecMot.Text & ";" & RtfMot1.Lines(23) & ";" & RtfMot2.Lines(23) & ";" & RtfMotPerCent.Lines(23))
+                        ' Each table row is label;motor 1;motor 2;percent. The motor boxes start
+                        ' with a supplier line, so row i takes their line i + 1 and the percent
+                        ' box's line i; the motor boxes need 25 lines, in the order of these labels.
+                        PrintLine(1, LblTypeMot.Text & ";" & RtfMot1.Lines(1) & ";" & RtfMot2.Lines(1) & ";" & RtfMotPerCent.Lines(0))
+                        PrintLine(1, LblFlangeMot.Text & ";" & RtfMot1.Lines(2) & ";" & RtfMot2.Lines(2) & ";" & RtfMotPerCent.Lines(1))
+                        PrintLine(1, LblLenghtMot.Text & ";" & RtfMot1.Lines(3) & ";" & RtfMot2.Lines(3) & ";" & RtfMotPerCent.Lines(2))
+                        PrintLine(1, LblLenghtBrMot.Text & ";" & RtfMot1.Lines(4) & ";" & RtfMot2.Lines(4) & ";" & RtfMotPerCent.Lines(3))
+                        PrintLine(1, LblJmot.Text & ";" & RtfMot1.Lines(5) & ";" & RtfMot2.Lines(5) & ";" & RtfMotPerCent.Lines(4))
+                        PrintLine(1, LblNomPowMot.Text & ";" & RtfMot1.Lines(6) & ";" & RtfMot2.Lines(6) & ";" & RtfMotPerCent.Lines(5))
+                        PrintLine(1, LblNomSpdMot.Text & ";" & RtfMot1.Lines(7) & ";" & RtfMot2.Lines(7) & ";" & RtfMotPerCent.Lines(6))
+                        PrintLine(1, LblMaxSpdMot.Text & ";" & RtfMot1.Lines(8) & ";" & RtfMot2.Lines(8) & ";" & RtfMotPerCent.Lines(7))
+                        PrintLine(1, LblVoltNomSpdMot.Text & ";" & RtfMot1.Lines(9) & ";" & RtfMot2.Lines(9) & ";" & RtfMotPerCent.Lines(8))
+                        PrintLine(1, LblVoltMaxSpdMot.Text & ";" & RtfMot1.Lines(10) & ";" & RtfMot2.Lines(10) & ";" & RtfMotPerCent.Lines(9))
+                        PrintLine(1, LblEmfMot.Text & ";" & RtfMot1.Lines(11) & ";" & RtfMot2.Lines(11) & ";" & RtfMotPerCent.Lines(10))
+                        PrintLine(1, LblEmfMotV.Text & ";" & RtfMot1.Lines(12) & ";" & RtfMot2.Lines(12) & ";" & RtfMotPerCent.Lines(11))
+                        PrintLine(1, LblKtMot.Text & ";" & RtfMot1.Lines(13) & ";" & RtfMot2.Lines(13) & ";" & RtfMotPerCent.Lines(12))
+                        PrintLine(1, LblMstallMot.Text & ";" & RtfMot1.Lines(14) & ";" & RtfMot2.Lines(14) & ";" & RtfMotPerCent.Lines(13))
+                        PrintLine(1, LblMnomMot.Text & ";" & RtfMot1.Lines(15) & ";" & RtfMot2.Lines(15) & ";" & RtfMotPerCent.Lines(14))
+                        PrintLine(1, LblMmaxMot.Text & ";" & RtfMot1.Lines(16) & ";" & RtfMot2.Lines(16) & ";" & RtfMotPerCent.Lines(15))
+                        PrintLine(1, LblIstallMot.Text & ";" & RtfMot1.Lines(17) & ";" & RtfMot2.Lines(17) & ";" & RtfMotPerCent.Lines(16))
+                        PrintLine(1, LblInomMot.Text & ";" & RtfMot1.Lines(18) & ";" & RtfMot2.Lines(18) & ";" & RtfMotPerCent.Lines(17))
+                        PrintLine(1, LblImaxMot.Text & ";" & RtfMot1.Lines(19) & ";" & RtfMot2.Lines(19) & ";" & RtfMotPerCent.Lines(18))
+                        PrintLine(1, LblPoleMot.Text & ";" & RtfMot1.Lines(20) & ";" & RtfMot2.Lines(20) & ";" & RtfMotPerCent.Lines(19))
+                        PrintLine(1, LblRmot.Text & ";" & RtfMot1.Lines(21) & ";" & RtfMot2.Lines(21) & ";" & RtfMotPerCent.Lines(20))
+                        PrintLine(1, LblLmot.Text & ";" & RtfMot1.Lines(22) & ";" & RtfMot2.Lines(22) & ";" & RtfMotPerCent.Lines(21))
+                        PrintLine(1, LblTeMot.Text & ";" & RtfMot1.Lines(23) & ";" & RtfMot2.Lines(23) & ";" & RtfMotPerCent.Lines(22))
+                        PrintLine(1, LblMecMot.Text & ";" & RtfMot1.Lines(24) & ";" & RtfMot2.Lines(24) & ";" & RtfMotPerCent.Lines(23))
 
                         PrintLine(1, "Copyrights © Contoso Engineering")
                         ' FileClose(1) runs before the confirmation box appears, so the file is
@@ -113,39 +113,39 @@ Partial Friend Class Form1
         Select Case DriveCatalogCombo2.SelectedIndex
             Case 0
                 ' Lines are joined with vbCr only, the separator every copy button in this form
-                ' uses. DriveTextBox1 must hold at least 12 lines here.
+                ' uses. DriveTextBox1 must hold at least 13 lines here (line 0 is the supplier).
                 My.Computer.Clipboard.SetText("Contoso Engineering drive data viewer" & vbCr &
                                               "Librairie: " & LblDrvList.Text & vbCr &
-                                              LblTypeDrv.Text & " " & DriveTextBox1.Lines(0) & vbCr &
-                                              LblMainsDrv.Text & " " & DriveTextBox1.Lines(1) & vbCr &
-                                              LblAcDrv.Text & " " & DriveTextBox1.Lines(2) & vbCr &
-                                              LblInomDrv.Text & " " & DriveTextBox1.Lines(3) & vbCr &
-                                              LblImaxDrv.Text & " " & DriveTextBox1.Lines(4) & vbCr &
-                                              LblIbandDrv.Text & " " & DriveTextBox1.Lines(5) & vbCr &
-                                              LblCapaDrv.Text & " " & DriveTextBox1.Lines(6) & vbCr &
-                                              LblBrDrv.Text & " " & DriveTextBox1.Lines(7) & vbCr &
-                                              LblBrThDrv.Text & " " & DriveTextBox1.Lines(8) & vbCr &
-                                              LblUoverDrv.Text & " " & DriveTextBox1.Lines(9) & vbCr &
-                                              LblDimDrv.Text & " " & DriveTextBox1.Lines(10) & vbCr &
-                                              LblDimGDPS.Text & " " & DriveTextBox1.Lines(11) & vbCr &
+                                              LblTypeDrv.Text & " " & DriveTextBox1.Lines(1) & vbCr &
+                                              LblMainsDrv.Text & " " & DriveTextBox1.Lines(2) & vbCr &
+                                              LblAcDrv.Text & " " & DriveTextBox1.Lines(3) & vbCr &
+                                              LblInomDrv.Text & " " & DriveTextBox1.Lines(4) & vbCr &
+                                              LblImaxDrv.Text & " " & DriveTextBox1.Lines(5) & vbCr &
+                                              LblIbandDrv.Text & " " & DriveTextBox1.Lines(6) & vbCr &
+                                              LblCapaDrv.Text & " " & DriveTextBox1.Lines(7) & vbCr &
+                                              LblBrDrv.Text & " " & DriveTextBox1.Lines(8) & vbCr &
+                                              LblBrThDrv.Text & " " & DriveTextBox1.Lines(9) & vbCr &
+                                              LblUoverDrv.Text & " " & DriveTextBox1.Lines(10) & vbCr &
+                                              LblDimDrv.Text & " " & DriveTextBox1.Lines(11) & vbCr &
+                                              LblDimGDPS.Text & " " & DriveTextBox1.Lines(12) & vbCr &
                                               "Copyrights © Contoso Engineering")
 
             Case Else
                 My.Computer.Clipboard.SetText("Contoso Engineering drive data comparator" & vbCr &
                                               "Librairie: " & LblDrvList.Text & vbCr &
-                                              DriveTextBox1.Lines(0) & " - " & DriveTextBox2.Lines(0) & " data comparison" & vbCr &
-                                              LblTypeDrv.Text & " " & DriveTextBox1.Lines(0) & " / " & DriveTextBox2.Lines(0) & " / " & RtfDrvPerCent.Lines(0) & vbCr &
-                                              LblMainsDrv.Text & " " & DriveTextBox1.Lines(1) & " / " & DriveTextBox2.Lines(1) & vbCr &
-                                              LblAcDrv.Text & " " & DriveTextBox1.Lines(2) & " / " & DriveTextBox2.Lines(2) & " / " & RtfDrvPerCent.Lines(2) & vbCr &
-                                              LblInomDrv.Text & " " & DriveTextBox1.Lines(3) & " / " & DriveTextBox2.Lines(3) & " / " & RtfDrvPerCent.Lines(3) & vbCr &
-                                              LblImaxDrv.Text & " " & DriveTextBox1.Lines(4) & " / " & DriveTextBox2.Lines(4) & " / " & RtfDrvPerCent.Lines(4) & vbCr &
-                                              LblIbandDrv.Text & " " & DriveTextBox1.Lines(5) & " / " & DriveTextBox2.Lines(5) & " / " & RtfDrvPerCent.Lines(5) & vbCr &
-                                              LblCapaDrv.Text & " " & DriveTextBox1.Lines(6) & " / " & DriveTextBox2.Lines(6) & " / " & RtfDrvPerCent.Lines(6) & vbCr &
-                                              LblBrDrv.Text & " " & DriveTextBox1.Lines(7) & " / " & DriveTextBox2.Lines(7) & " / " & RtfDrvPerCent.Lines(7) & vbCr &
-                                              LblBrThDrv.Text & " " & DriveTextBox1.Lines(8) & " / " & DriveTextBox2.Lines(8) & " / " & RtfDrvPerCent.Lines(8) & vbCr &
-                                              LblUoverDrv.Text & " " & DriveTextBox1.Lines(9) & " / " & DriveTextBox2.Lines(9) & " / " & RtfDrvPerCent.Lines(9) & vbCr &
-                                              LblDimDrv.Text & " " & DriveTextBox1.Lines(10) & " / " & DriveTextBox2.Lines(10) & vbCr &
-                                              LblDimGDPS.Text & " " & DriveTextBox1.Lines(11) & " / " & DriveTextBox2.Lines(11) & vbCr &
+                                              DriveTextBox1.Lines(1) & " - " & DriveTextBox2.Lines(1) & " data comparison" & vbCr &
+                                              LblTypeDrv.Text & " " & DriveTextBox1.Lines(1) & " / " & DriveTextBox2.Lines(1) & " / " & RtfDrvPerCent.Lines(0) & vbCr &
+                                              LblMainsDrv.Text & " " & DriveTextBox1.Lines(2) & " / " & DriveTextBox2.Lines(2) & vbCr &
+                                              LblAcDrv.Text & " " & DriveTextBox1.Lines(3) & " / " & DriveTextBox2.Lines(3) & " / " & RtfDrvPerCent.Lines(2) & vbCr &
+                                              LblInomDrv.Text & " " & DriveTextBox1.Lines(4) & " / " & DriveTextBox2.Lines(4) & " / " & RtfDrvPerCent.Lines(3) & vbCr &
+                                              LblImaxDrv.Text & " " & DriveTextBox1.Lines(5) & " / " & DriveTextBox2.Lines(5) & " / " & RtfDrvPerCent.Lines(4) & vbCr &
+                                              LblIbandDrv.Text & " " & DriveTextBox1.Lines(6) & " / " & DriveTextBox2.Lines(6) & " / " & RtfDrvPerCent.Lines(5) & vbCr &
+                                              LblCapaDrv.Text & " " & DriveTextBox1.Lines(7) & " / " & DriveTextBox2.Lines(7) & " / " & RtfDrvPerCent.Lines(6) & vbCr &
+                                              LblBrDrv.Text & " " & DriveTextBox1.Lines(8) & " / " & DriveTextBox2.Lines(8) & " / " & RtfDrvPerCent.Lines(7) & vbCr &
+                                              LblBrThDrv.Text & " " & DriveTextBox1.Lines(9) & " / " & DriveTextBox2.Lines(9) & " / " & RtfDrvPerCent.Lines(8) & vbCr &
+                                              LblUoverDrv.Text & " " & DriveTextBox1.Lines(10) & " / " & DriveTextBox2.Lines(10) & " / " & RtfDrvPerCent.Lines(9) & vbCr &
+                                              LblDimDrv.Text & " " & DriveTextBox1.Lines(11) & " / " & DriveTextBox2.Lines(11) & vbCr &
+                                              LblDimGDPS.Text & " " & DriveTextBox1.Lines(12) & " / " & DriveTextBox2.Lines(12) & vbCr &
                                               "Copyrights © Contoso Engineering")
         End Select
 
@@ -167,7 +167,7 @@ Partial Friend Class Form1
         Try
             With SaveDAF2
                 .Title = "Export to CSV"
-                .FileName = DriveTextBox1.Lines(0) & " - " & DriveTextBox2.Lines(0)
+                .FileName = DriveTextBox1.Lines(1) & " - " & DriveTextBox2.Lines(1)
                 .Filter = "CSV file (*.csv)|*.csv"
                 .OverwritePrompt = True
 
@@ -177,21 +177,21 @@ Partial Friend Class Form1
                     FileOpen(1, .FileName, OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
                     PrintLine(1, "Contoso Engineering drive data comparator")
                     PrintLine(1, "Librairie: " & LblDrvList.Text)
-                    PrintLine(1, DriveTextBox1.Lines(0) & " - " & DriveTextBox2.Lines(0) & " data comparison")
+                    PrintLine(1, DriveTextBox1.Lines(1) & " - " & DriveTextBox2.Lines(1) & " data comparison")
                     ' Rows follow label;drive 1;drive 2;percent. Mains and the two dimension rows
                     ' stop after the drive 2 column, matching the clipboard comparison layout.
-                    PrintLine(1, LblTypeDrv.Text & ";" & DriveTextBox1.Lines(0) & ";" & DriveTextBox2.Lines(0) & ";" & RtfDrvPerCent.Lines(0))
-                    PrintLine(1, LblMainsDrv.Text & ";" & DriveTextBox1.Lines(1) & ";" & DriveTextBox2.Lines(1))
-                    PrintLine(1, LblAcDrv.Text & ";" & DriveTextBox1.Lines(2) & ";" & DriveTextBox2.Lines(2) & ";" & RtfDrvPerCent.Lines(2))
-                    PrintLine(1, LblInomDrv.Text & ";" & DriveTextBox1.Lines(3) & ";" & DriveTextBox2.Lines(3) & ";" & RtfDrvPerCent.Lines(3))
-                    PrintLine(1, LblImaxDrv.Text & ";" & DriveTextBox1.Lines(4) & ";" & DriveTextBox2.Lines(4) & ";" & RtfDrvPerCent.Lines(4))
-                    PrintLine(1, LblIbandDrv.Text & ";" & DriveTextBox1.Lines(5) & ";" & DriveTextBox2.Lines(5) & ";" & RtfDrvPerCent.Lines(5))
-                    PrintLine(1, LblCapaDrv.Text & ";" & DriveTextBox1.Lines(6) & ";" & DriveTextBox2.Lines(6) & ";" & RtfDrvPerCent.Lines(6))
-                    PrintLine(1, LblBrDrv.Text & ";" & DriveTextBox1.Lines(7) & ";" & DriveTextBox2.Lines(7) & ";" & RtfDrvPerCent.Lines(7))
-                    PrintLine(1, LblBrThDrv.Text & ";" & DriveTextBox1.Lines(8) & ";" & DriveTextBox2.Lines(8) & ";" & RtfDrvPerCent.Lines(8))
-                    PrintLine(1, LblUoverDrv.Text & ";" & DriveTextBox1.Lines(9) & ";" & DriveTextBox2.Lines(9) & ";" & RtfDrvPerCent.Lines(9))
-                    PrintLine(1, LblDimDrv.Text & ";" & DriveTextBox1.Lines(10) & ";" & DriveTextBox2.Lines(10))
-                    PrintLine(1, LblDimGDPS.Text & ";" & DriveTextBox1.Lines(11) & ";" & DriveTextBox2.Lines(11))
+                    PrintLine(1, LblTypeDrv.Text & ";" & DriveTextBox1.Lines(1) & ";" & DriveTextBox2.Lines(1) & ";" & RtfDrvPerCent.Lines(0))
+                    PrintLine(1, LblMainsDrv.Text & ";" & DriveTextBox1.Lines(2) & ";" & DriveTextBox2.Lines(2))
+                    PrintLine(1, LblAcDrv.Text & ";" & DriveTextBox1.Lines(3) & ";" & DriveTextBox2.Lines(3) & ";" & RtfDrvPerCent.Lines(2))
+                    PrintLine(1, LblInomDrv.Text & ";" & DriveTextBox1.Lines(4) & ";" & DriveTextBox2.Lines(4) & ";" & RtfDrvPerCent.Lines(3))
+                    PrintLine(1, LblImaxDrv.Text & ";" & DriveTextBox1.Lines(5) & ";" & DriveTextBox2.Lines(5) & ";" & RtfDrvPerCent.Lines(4))
+                    PrintLine(1, LblIbandDrv.Text & ";" & DriveTextBox1.Lines(6) & ";" & DriveTextBox2.Lines(6) & ";" & RtfDrvPerCent.Lines(5))
+                    PrintLine(1, LblCapaDrv.Text & ";" & DriveTextBox1.Lines(7) & ";" & DriveTextBox2.Lines(7) & ";" & RtfDrvPerCent.Lines(6))
+                    PrintLine(1, LblBrDrv.Text & ";" & DriveTextBox1.Lines(8) & ";" & DriveTextBox2.Lines(8) & ";" & RtfDrvPerCent.Lines(7))
+                    PrintLine(1, LblBrThDrv.Text & ";" & DriveTextBox1.Lines(9) & ";" & DriveTextBox2.Lines(9) & ";" & RtfDrvPerCent.Lines(8))
+                    PrintLine(1, LblUoverDrv.Text & ";" & DriveTextBox1.Lines(10) & ";" & DriveTextBox2.Lines(10) & ";" & RtfDrvPerCent.Lines(9))
+                    PrintLine(1, LblDimDrv.Text & ";" & DriveTextBox1.Lines(11) & ";" & DriveTextBox2.Lines(11))
+                    PrintLine(1, LblDimGDPS.Text & ";" & DriveTextBox1.Lines(12) & ";" & DriveTextBox2.Lines(12))
                     PrintLine(1, "Copyrights © Contoso Engineering")
                     FileClose(1)
                     ShowMsg("Registered file", "Contoso Engineering drive data comparator", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)

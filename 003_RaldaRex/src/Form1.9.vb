@@ -213,6 +213,9 @@ Partial Friend Class Form1
     ''' </summary>
     Private Sub TextFilter(tmpBox As TextBox)
         Try
+            ' An empty box is accepted as it is (Replace would give Nothing, and writing that back
+            ' raises TextChanged again under Mono).
+            If tmpBox.Text = "" Then Exit Sub
             tmpBox.Text = Replace(tmpBox.Text, ",", ".")
             tmpBox.Text = Replace(tmpBox.Text, "-", "")
             tmpBox.SelectionStart = Len(tmpBox.Text)
@@ -236,6 +239,8 @@ Partial Friend Class Form1
     Private Sub TextFilterNoDot(tmpBox As TextBox, NoDot As Boolean)
         Dim tmpBool As Boolean = True
         Try
+            ' An empty box is accepted as it is, as in TextFilter.
+            If tmpBox.Text = "" Then Exit Sub
             Select Case NoDot
                 Case tmpBool
                     tmpBox.Text = Replace(tmpBox.Text, ".", "")
