@@ -56,7 +56,7 @@ Friend Class FrmData
             RTFWiew("Nominal speed    [rpm]: " + FrmMain.MotNomSpeedVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.SkyBlue)
             RTFWiew("Maximal speed    [rpm]: " + FrmMain.MotMaxSpeedVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.SkyBlue)
             ' Rounded to three decimals, e.g. 0.45678 shows as 0.457.
-            RTFWiew("EMF constant [V/rad/s]: " + CStr(Math.Round(FrmMain.MotEMFVar(FrmMain.CmbMotXML.SelectedIndex), 3)) + Chr(13), Color.Violet)
+            RTFWiew("EMF constant [V/rad/s]: " + CStr(Math.Round(CDbl(FrmMain.MotEMFVar(FrmMain.CmbMotXML.SelectedIndex)), 3)) + Chr(13), Color.Violet)
             RTFWiew("Torque constant [Nm/A]: " + FrmMain.MotKTVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.Violet)
             RTFWiew("Stall torque      [Nm]: " + FrmMain.MotStallTorqueVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.PaleGreen)
             RTFWiew("Nominal torque    [Nm]: " + FrmMain.MotNomTorqueVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.PaleGreen)

@@ -377,6 +377,9 @@ Partial Friend Class FrmMain
     ''' </summary>
     Private Sub TxtFilter(tmpBox As TextBox)
         Try
+            ' An empty box is accepted as it is (Replace would give Nothing, and writing that back
+            ' raises TextChanged again under Mono).
+            If tmpBox.Text = "" Then Exit Sub
             tmpBox.Text = Replace(tmpBox.Text, ",", ".")
             tmpBox.Text = Replace(tmpBox.Text, "-", "")
 
