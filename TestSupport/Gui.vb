@@ -33,3 +33,18 @@ Public Module Gui
     End Sub
 
 End Module
+
+''' <summary>
+''' Base of the test classes: after each test the windows it left open are disposed, so that a test
+''' that fails half-way does not hand its window to the next one.
+''' </summary>
+Public MustInherit Class WindowTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each window In Application.OpenForms.Cast(Of Form)().ToArray()
+            window.Dispose()
+        Next
+    End Sub
+
+End Class

@@ -13,9 +13,6 @@ Partial Friend Class FrmElectrical
     Friend WithEvents Frame2 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
 
-    ' Fonction pour désactiver le bouton X:
-    Private Const CP_NOCLOSE_BUTTON As Integer = &H200
-
     ''' <summary>
     ''' Each form instance has its own counter, starting at 0. A new instance of the window
     ''' therefore always starts counting from zero.

@@ -626,6 +626,9 @@ Partial Friend Class FrmMain
         ' character earlier in the text stays. Commas become points first, so "12,5" reads "12.5",
         ' and "12a" is cut to "12".
         Try
+            ' An empty box is accepted as it is (Replace would give Nothing, and writing that back
+            ' raises TextChanged again under Mono).
+            If tmpBox.Text = "" Then Exit Sub
             'replaces the comma by the point 
             tmpBox.Text = Replace(tmpBox.Text, ",", ".")
             'positions at the end of the line
@@ -634,9 +637,7 @@ Partial Friend Class FrmMain
             If Not (IsNumeric(Strings.Right(tmpBox.Text, 1)) Or Strings.Right(tmpBox.Text, 1) = "." Or Strings.Right(tmpBox.Text, 1) = "-") Then
                 ' if not, I remove that characther
                 If Len(tmpBox.Text) > 0 Then
-                    ' An empty box also fails the test, because Right returns "", which is neither
-                    ' numeric nor a point; the length check stops the cut. Setting Text moves the
-                    ' caret, hence the repositioning.
+                    ' Setting Text moves the caret, hence the repositioning.
                     tmpBox.Text = Strings.Left(tmpBox.Text, Len(tmpBox.Text) - 1)
                     'repositions at the end
                     tmpBox.SelectionStart = Len(tmpBox.Text)

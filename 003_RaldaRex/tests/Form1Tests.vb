@@ -2,6 +2,7 @@ Imports System.IO
 Imports RaldaRex.My
 
 Public Class Form1Tests
+    Inherits WindowTests
 
     Private Shared Function Start() As Form1
         Dim f As Form1 = MyProject.Forms.Form1

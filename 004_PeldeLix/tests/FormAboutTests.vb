@@ -2,6 +2,7 @@ Imports System.IO
 Imports PeldeLix.My
 
 Public Class FormAboutTests
+    Inherits WindowTests
 
     Private Shared Function OpenAbout() As FormAbout
         Dim f As FormAbout = MyProject.Forms.FormAbout

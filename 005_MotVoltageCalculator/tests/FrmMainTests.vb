@@ -2,6 +2,7 @@ Imports System.IO
 Imports MotVoltageCalculator.My
 
 Public Class FrmMainTests
+    Inherits WindowTests
 
     Private Shared Function Start() As FrmMain
         Dim f As FrmMain = MyProject.Forms.FrmMain
