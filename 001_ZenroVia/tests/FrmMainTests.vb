@@ -24,13 +24,19 @@ Public Class FrmMainTests
         Dim f = Start()
         AddKnownInertia(f, "0.009", "Load")
         f.TextJMotm.Text = "0.001"
-        f.TextSpeed.Text = "3000"
-        f.TextAccTime.Text = "0.1"
-        f.TextConstTime.Text = "0.8"
-        f.TextDecTime.Text = "0.1"
-        f.TextLoadTorque.Text = "1"
+        SetCycle(f, "0.8", "0")
         Return f
     End Function
+
+    ''' <summary>3000 rpm, 0.1 s ramps, the given constant-speed and wait times, and 1 Nm of load.</summary>
+    Private Shared Sub SetCycle(f As FrmMain, constant As String, wait As String)
+        f.TextSpeed.Text = "3000"
+        f.TextAccTime.Text = "0.1"
+        f.TextConstTime.Text = constant
+        f.TextDecTime.Text = "0.1"
+        f.TextWaitTime.Text = wait
+        f.TextLoadTorque.Text = "1"
+    End Sub
 
     <Fact>
     Public Sub StartShowsTheTitleAndAnEmptyInertiaTable()
@@ -257,12 +263,7 @@ Public Class FrmMainTests
         Dim electrical = MyProject.Forms.FrmElectrical
         electrical.CmbMotXML.SelectedIndex = 2
         electrical.CmbDrvXML.SelectedIndex = 2
-        f.TextSpeed.Text = "3000"
-        f.TextAccTime.Text = "0.1"
-        f.TextConstTime.Text = "0.3"
-        f.TextDecTime.Text = "0.1"
-        f.TextWaitTime.Text = "0.5"
-        f.TextLoadTorque.Text = "1"
+        SetCycle(f, "0.3", "0.5")
         Return f
     End Function
 

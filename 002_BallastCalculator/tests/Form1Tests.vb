@@ -22,8 +22,8 @@ Public Class Form1Tests
             Assert.Equal("1", f.TxtEff.Text)
             Assert.True(f.RadioButton1.Checked)
             Assert.True(f.RadioButton3.Checked)
-            Assert.Empty(answers.Messages)
             f.Close()
+            Assert.Empty(answers.Messages)
         End Using
     End Sub
 
