@@ -8,7 +8,7 @@ gcc -shared -fPIC -O2 -I/usr/include/mono-2.0 -o stubs/bin/libmono-profiler-shel
 gcc -shared -fPIC -O2 -o stubs/bin/libuser32x11.so stubs/user32.c -lX11
 dotnet build Suite.slnx
 . "$here/stubs/env.sh"
-runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+runner=$(dotnet nuget locals global-packages --list | sed "s/^global-packages: //")xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 status=0
 for tests in */tests/bin/Debug/net48/*.Tests.dll; do
   (cd "$(dirname "$tests")" && xvfb-run -a mono "$runner" "$(basename "$tests")" -parallel none -noshadow) || status=1
