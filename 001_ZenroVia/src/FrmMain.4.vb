@@ -374,9 +374,10 @@ Partial Friend Class FrmMain
                     For i = 1 To TabSize
                         ' Each listed inertia becomes a comma-separated line of slot, name and
                         ' value. Str uses a period and drops the leading zero, so slot 2 named
-                        ' Pulley holding 0.0015 gives " 2, Pulley,  .0015". Only positive slots
+                        ' Pulley holding 0.0015 gives " 2, "Pulley",  .0015". The name is quoted,
+                        ' so Input reads it back whole even when it holds a comma. Only positive slots
                         ' appear, so the slot number, not the line position, identifies each row.
-                        If InertiaDbl(i) > 0 Then PrintLine(1, Str(i) & ", " & InertiaStr(i) & ", " & Str(InertiaDbl(i)))
+                        If InertiaDbl(i) > 0 Then PrintLine(1, Str(i) & ", " & Chr(34) & InertiaStr(i) & Chr(34) & ", " & Str(InertiaDbl(i)))
                     Next
                     FileClose(1)
 

@@ -266,7 +266,7 @@ Partial Class FrmRay
         '
         Me.Command5.BackColor = System.Drawing.Color.FromArgb(CType(CType(15, Byte), Integer), CType(CType(43, Byte), Integer), CType(CType(72, Byte), Integer))
         Me.Command5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Command5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command5.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Command5.Location = New System.Drawing.Point(100, 21)
         Me.Command5.Name = "Command5"
         Me.Command5.Size = New System.Drawing.Size(17, 17)

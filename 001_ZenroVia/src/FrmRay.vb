@@ -6,6 +6,21 @@
 Friend Class FrmRay
 
     ''' <summary>
+    ''' Window class style that removes the close button from the title bar, as in FrmCylinder:
+    ''' FrmMain keeps this window for the program's life and disposes it itself.
+    ''' </summary>
+    Private Const CP_NOCLOSE_BUTTON As Integer = &H200
+
+    ' Disable the close button of the window:
+    Protected Overrides ReadOnly Property CreateParams() As CreateParams
+        Get
+            Dim baseCreateParams As CreateParams = MyBase.CreateParams
+            baseCreateParams.ClassStyle = (baseCreateParams.ClassStyle Or CP_NOCLOSE_BUTTON)
+            Return baseCreateParams
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Mass in kg, radius in mm as typed, inertia in kg·m², forces in N (fVertRayAlpha is the full
     ''' weight, fVertRay its component at the angle aAlpha in degrees), torque in Nm.
     ''' </summary>

@@ -7,6 +7,21 @@
 ''' </summary>
 Friend Class FrmTrajectory
 
+    ''' <summary>
+    ''' Window class style that removes the close button from the title bar, as in FrmCylinder:
+    ''' FrmMain keeps this window for the program's life and disposes it itself.
+    ''' </summary>
+    Private Const CP_NOCLOSE_BUTTON As Integer = &H200
+
+    ' Disable the close button of the window:
+    Protected Overrides ReadOnly Property CreateParams() As CreateParams
+        Get
+            Dim baseCreateParams As CreateParams = MyBase.CreateParams
+            baseCreateParams.ClassStyle = (baseCreateParams.ClassStyle Or CP_NOCLOSE_BUTTON)
+            Return baseCreateParams
+        End Get
+    End Property
+
     Private Sub MnuLinScrew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MnuLinScrew.Click
         LinScrew()
     End Sub
