@@ -32,6 +32,20 @@ Public Module Gui
         End Try
     End Sub
 
+    ''' <summary>Runs a job on this thread under the given culture, as on a machine set to it.</summary>
+    Public Sub WithCulture(name As String, job As Action)
+        Dim thread = Threading.Thread.CurrentThread
+        Dim kept = {thread.CurrentCulture, thread.CurrentUICulture}
+        thread.CurrentCulture = New Globalization.CultureInfo(name)
+        thread.CurrentUICulture = thread.CurrentCulture
+        Try
+            job()
+        Finally
+            thread.CurrentCulture = kept(0)
+            thread.CurrentUICulture = kept(1)
+        End Try
+    End Sub
+
 End Module
 
 ''' <summary>

@@ -67,6 +67,7 @@ Partial Friend Class FrmMain
 
                 cloneCult.NumberFormat.NumberDecimalSeparator = "."
                 System.Windows.Forms.Application.CurrentCulture = cloneCult
+                System.Threading.Thread.CurrentThread.CurrentCulture = cloneCult
             End If
             'Apply current car of decimal separator
 

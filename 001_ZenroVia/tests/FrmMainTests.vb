@@ -212,6 +212,26 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Public Sub ResonanceWindowComputesTypedInputs()
+        Using answers As New ModalAnswers()
+            Dim f = Start()
+            f.CmdScrew.PerformClick()
+            Dim screw = MyProject.Forms.FrmScrew
+            screw.TextMasseVis.Text = "100"
+            screw.TextVis.Text = "10"
+            screw.CmdResScrew.PerformClick()
+            Dim resonance = MyProject.Forms.FrmFrequence
+            resonance.TextJ1.Text = "0.0005" : resonance.TextJ2.Text = "0.0003" : resonance.TextHvis.Text = "0.016" : resonance.TextDvis.Text = "0.032" : resonance.TextLvis.Text = "1.3"
+            resonance.Command2.PerformClick()
+            Assert.Equal({"337.36", "168.68", "112.45", "865.36", "432.68", "288.45"},
+                         {resonance.TextFcomp.Text, resonance.TextEstComp.Text, resonance.TextEstComp2.Text, resonance.TextFtors.Text, resonance.TextEstTors.Text, resonance.TextEstTors2.Text})
+            resonance.TextLvis.Text = "0"
+            Assert.False(resonance.Command2.Visible)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TrajectoryKindsGiveDistancesTimesAndMotorValues()
         Using answers As New ModalAnswers()
             Dim f = Start()
@@ -327,7 +347,7 @@ Public Class FrmMainTests
             f = MyProject.Forms.FrmMain
             Assert.Equal({"0.00095", "3000", "0.1", "1"}, {f.TextJMotm.Text, f.TextSpeed.Text, f.TextAccTime.Text, f.TextLoadTorque.Text})
             Assert.StartsWith("J1 : Load (Known inertia) = 0.002", f.List1.Items(0))
-            Assert.StartsWith("J2 : 100 Kg pitch: 10 mm", f.List1.Items(1))
+            Assert.StartsWith("J2 :  100 Kg pitch: 10 mm", f.List1.Items(1))
             Dim resonance = MyProject.Forms.FrmFrequence
             Assert.Equal({"0.000123307512", "0.000253302959", "0.01"}, {resonance.TextJ1.Text, resonance.TextJ2.Text, resonance.TextHvis.Text})
             Assert.Equal(load, MyProject.Forms.FrmElectrical.PercentMav.Text)
@@ -336,6 +356,35 @@ Public Class FrmMainTests
             Assert.Equal(report, Assert.Single(File.ReadAllLines(log)))
             f.Close()
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADescriptionWithACommaSurvivesOpenProject()
+        Dim report = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
+        Using answers As New ModalAnswers(report, Path.ChangeExtension(report, ".ime2"))
+            Dim f = Start()
+            AddKnownInertia(f, "0.05", "Table, steel")
+            AddKnownInertia(f, "0.01", "Hub")
+            f.TextProjet.Text = "Axis"
+            f.MnuFileSave.PerformClick()
+            f.MnuInitialize.PerformClick()
+            f.MnuOpenStructure.PerformClick()
+            f = MyProject.Forms.FrmMain
+            Assert.Equal({"J1 : Table, steel (Known inertia) = 0.05", "J2 : Hub (Known inertia) = 0.01", "0.06"}, {f.List1.Items(0), f.List1.Items(1), f.TextResultatm.Text})
+            Assert.DoesNotContain("Input past end of file.", answers.Messages)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResultsUseAPeriodUnderACommaCulture()
+        WithCulture("de-DE", Sub()
+                                 Using answers As New ModalAnswers()
+                                     Dim f = StartWithCycle()
+                                     Assert.Equal("14.085", f.TextTotTorque.Text)
+                                     f.Close()
+                                 End Using
+                             End Sub)
     End Sub
 
     <Fact>

@@ -139,6 +139,7 @@ Partial Class Form1
                 Dim cultureInfo As CultureInfo = CType(Application.CurrentCulture.Clone(), CultureInfo)
                 cultureInfo.NumberFormat.NumberDecimalSeparator = "."
                 Application.CurrentCulture = cultureInfo
+                System.Threading.Thread.CurrentThread.CurrentCulture = cultureInfo
             End If
 
             ' The title is changed after the culture switch, which has no effect on it.

@@ -220,4 +220,16 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ResultsUseAPeriodUnderACommaCulture()
+        WithCulture("de-DE", Sub()
+                                 Using answers As New ModalAnswers()
+                                     Dim f = Start()
+                                     Fill(f)
+                                     Assert.Equal("6.571", f.TxtLoadPower.Text)
+                                     f.Close()
+                                 End Using
+                             End Sub)
+    End Sub
+
 End Class

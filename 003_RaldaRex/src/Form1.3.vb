@@ -23,6 +23,7 @@ Partial Class Form1
                 Dim customCulture As System.Globalization.CultureInfo = CType(Application.CurrentCulture.Clone(), CultureInfo)
                 customCulture.NumberFormat.NumberDecimalSeparator = "."
                 Application.CurrentCulture = customCulture
+                System.Threading.Thread.CurrentThread.CurrentCulture = customCulture
             End If
             ' retrieve the AppVersion in case the AssemblyInfo.vb contain specified values for assembly and/or fileversions
             Me.Text = Me.Text & AppVersion

@@ -230,4 +230,17 @@ Public Class Form1Tests
                           End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ResultsUseAPeriodUnderACommaCulture()
+        WithCulture("de-DE", Sub()
+                                 Using answers As New ModalAnswers()
+                                     Dim f = Start()
+                                     f.TabControl1.SelectedIndex = 2
+                                     f.CmbMotXML3.SelectedIndex = 1
+                                     Assert.Equal("0.693", f.TxtCalcTqCst.Text)
+                                     f.Close()
+                                 End Using
+                             End Sub)
+    End Sub
+
 End Class

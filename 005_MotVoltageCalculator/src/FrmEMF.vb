@@ -65,8 +65,8 @@ Friend Class FrmEMF
     End Sub
 
     ''' <summary>
-    ''' k is the new EMF over the actual one; e.g. 52.36 instead of 41.89 gives k = 1.25, so Kt
-    ''' 0.693 becomes 0.866, R 6.2 becomes 9.688 and a current of 5.77 becomes 4.616. Without a
+    ''' k is the new EMF over the actual one; e.g. 52.36 instead of 41.89 gives k = 1.24994, so Kt
+    ''' 0.693 becomes 0.866, R 6.2 becomes 9.687 and a current of 5.77 becomes 4.616. Without a
     ''' positive actual and new EMF the new values are blank.
     ''' </summary>
     Private Sub NewWinding()

@@ -108,6 +108,7 @@ Partial Friend Class FrmMain
                 Dim cultureInfo As CultureInfo = CType(Application.CurrentCulture.Clone(), CultureInfo)
                 cultureInfo.NumberFormat.NumberDecimalSeparator = "."
                 System.Windows.Forms.Application.CurrentCulture = cultureInfo
+                System.Threading.Thread.CurrentThread.CurrentCulture = cultureInfo
             End If
 
             ' Appends the version to the designer caption with a space, so a caption "X" becomes

@@ -220,4 +220,15 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ResultsUseAPeriodUnderACommaCulture()
+        WithCulture("de-DE", Sub()
+                                 Using answers As New ModalAnswers()
+                                     Dim f = StartWithMotor()
+                                     Assert.Equal("0.693 Nm/Arms", f.LblKt.Text)
+                                     f.Close()
+                                 End Using
+                             End Sub)
+    End Sub
+
 End Class
