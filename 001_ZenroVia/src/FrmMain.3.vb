@@ -511,10 +511,11 @@ Partial Friend Class FrmMain
                 End With 'end the with block
             End Using 'exit dialog
         Catch ex As Exception
-            ' Whatever the error number, the exception ends the handler without any message.
+            ' Any error other than the cancel code is reported to the user in a message.
             If Err.Number = 32755 Then '32755 is the user hits the cancel button  
                 Exit Sub
             End If
+            MessageBox.Show(ex.Message, "Motion Calculator", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
         ' Fin du bloc simple pour ouvrir le fichier xxx.txt
 	End Sub
