@@ -212,10 +212,10 @@ Partial Friend Class FrmMain
                         ' nothing at all is written and no message is shown.
                         Exit Sub
                     End If
-                    ' Each data file path is derived by replacing ".txt" in the full chosen path,
+                    ' Each data file path is derived by changing the extension of the full chosen path,
                     ' e.g. C:\Projects\Axis1.txt becomes C:\Projects\Axis1.ibrc. The path is kept
                     ' in FileBr, a class-level field, so it outlives this method.
-                    FileBr = Replace(New System.IO.DirectoryInfo(.FileName).FullName, ".txt", ".ibrc")
+                    FileBr = System.IO.Path.ChangeExtension(New System.IO.DirectoryInfo(.FileName).FullName, ".ibrc")
                     FileOpen(1, FileBr, OpenMode.Output)
                     ' The first line joins motor type, drive type and project title with
                     ' underscores. The lines after it carry no labels, so each value is known only
@@ -244,7 +244,7 @@ Partial Friend Class FrmMain
                     PrintLine(1, CStr(DrvOverVolt))
                     FileClose(1)
                     'file voltage
-                    FileVolt = Replace(New System.IO.DirectoryInfo(.FileName).FullName, ".txt", ".amvc")
+                    FileVolt = System.IO.Path.ChangeExtension(New System.IO.DirectoryInfo(.FileName).FullName, ".amvc")
                     FileOpen(1, FileVolt, OpenMode.Output)
                     ' The .amvc header holds only the motor type and project title, without the
                     ' drive type used in the .ibrc header.
@@ -270,7 +270,7 @@ Partial Friend Class FrmMain
                     FileClose(1)
                     ' The .ime2 file holds the fullest project state: a long run of fixed
                     ' positions followed by a variable-length inertia table.
-                    FileNameStructure = Replace(New System.IO.DirectoryInfo(.FileName).FullName, ".txt", ".ime2")
+                    FileNameStructure = System.IO.Path.ChangeExtension(New System.IO.DirectoryInfo(.FileName).FullName, ".ime2")
                     FileOpen(1, FileNameStructure, OpenMode.Output)
                     PrintLine(1, ProjectTitle)
                     PrintLine(1, CStr(Ratio))
@@ -390,8 +390,8 @@ Partial Friend Class FrmMain
         Catch ex As Exception
 
             ' The error is classified through Err.Number, which the runtime fills from the caught
-            ' exception. Any number not listed falls through Case Else, and the method ends
-            ' without a message.
+            ' exception. Any number not listed falls through Case Else, which shows the error
+            ' message.
             Select Case Err.Number
                 Case 53
                     MessageBox.Show("Invalid file name !", "Motion Calculator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -405,7 +405,10 @@ Partial Friend Class FrmMain
                     ' user click on cancel button on save file box... do nothing.
                     Exit Sub
                 Case Else
+                    MessageBox.Show(ex.Message, "Motion Calculator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Select
+        Finally
+            FileClose(1)
         End Try
     End Sub
 

@@ -317,7 +317,8 @@ Public Class FrmMainTests
         Dim report = Path.Combine(folder, "Axis.txt")
         Dim log = Path.GetTempFileName()
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
-        Using answers As New ModalAnswers(report, Path.ChangeExtension(report, ".ime2"), report)
+        Dim upperCase = Path.Combine(folder, "Copy.TXT")
+        Using answers As New ModalAnswers(report, Path.ChangeExtension(report, ".ime2"), report, upperCase)
             Dim f = StartWithMotorAndDrive()
             f.CmdScrew.PerformClick()
             Dim screw = MyProject.Forms.FrmScrew
@@ -354,6 +355,10 @@ Public Class FrmMainTests
 
             f.MnuFileOpen.PerformClick()
             Assert.Equal(report, Assert.Single(File.ReadAllLines(log)))
+
+            f.MnuFileSave.PerformClick()
+            Assert.Contains("PROJECT TITLE: Axis", File.ReadAllLines(upperCase))
+            Assert.True(File.Exists(Path.Combine(folder, "Copy.ime2")))
             f.Close()
         End Using
     End Sub
