@@ -234,6 +234,7 @@ Partial Friend Class Form1
             Select Case Err.Number
                 Case 5
                     MessageBox.Show("Empty file!", "Motors & drives list", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    XMLack = True
                     Exit Sub
                 ' Setting XMLack here makes InitForm and the end of this method skip the combo
                 ' resets from then on.
@@ -245,6 +246,7 @@ Partial Friend Class Form1
                     ' Any other error is reported, and the form keeps whatever lists were filled
                     ' before the failure.
                     ShowMsg(Err.Number & " " & Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    XMLack = True
             End Select
         End Try
 

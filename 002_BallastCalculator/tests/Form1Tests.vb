@@ -194,7 +194,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub WithoutCataloguesTheWindowStillOpens()
+    Public Sub WithoutUsableCataloguesTheWindowStillOpens()
         Using answers As New ModalAnswers()
             WithoutCatalogues(Sub()
                                   Dim f = Start()
@@ -203,6 +203,14 @@ Public Class Form1Tests
                                   Assert.Equal("0", f.TxtJtot.Text)
                                   f.Close()
                               End Sub)
+        End Using
+        Using answers As New ModalAnswers()
+            WithCatalogueText("XmlMotorList.xml", "", Sub()
+                                                          Dim f = Start()
+                                                          Assert.Equal("Empty file!", Assert.Single(answers.Messages))
+                                                          Assert.Equal("0", f.TxtJtot.Text)
+                                                          f.Close()
+                                                      End Sub)
         End Using
     End Sub
 
