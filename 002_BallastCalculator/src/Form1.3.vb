@@ -91,7 +91,7 @@ Partial Friend Class Form1
             TxtResAvPower.Text = ""
             TxtResMaxPower.Text = ""
             ' A zero deceleration time would divide by zero below. If any of the three values is
-            ' zero, LoadPower and TxtLoadPower keep their previous values.
+            ' zero, LoadPower is set to zero and TxtLoadPower is cleared.
             If Not DecTime = 0 And Not CycTime = 0 And Not StartSpeed = 0 Then
                 Select Case TypeOfRun
                     Case 1
@@ -122,6 +122,9 @@ Partial Friend Class Form1
                 End Select
                 ' Shown in kW to three decimals through implicit Double-to-String conversion.
                 TxtLoadPower.Text = Math.Round(LoadPower / 1000, 3)
+            Else
+                LoadPower = 0
+                TxtLoadPower.Text = ""
             End If
         Catch ex As Exception
             ShowMsg(Err.Number & " " & Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -336,6 +339,9 @@ Partial Friend Class Form1
             ' without a message.
             Select Case Err.Number
                 Case 13
+                    Energy = 0
+                    TxtCapaBoxVal.Text = "0"
+                    TxtCapaTot.Text = "0"
                     Err.Clear()
                 Case Else
                     ShowMsg(Err.Number & " " & Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -505,11 +511,14 @@ Partial Friend Class Form1
                 End With
             End Using
         Catch ex As Exception
-            ' Only error 53 (file not found) shows a message. Any other exception ends the method
-            ' silently.
+            ' Error 53 (file not found) shows an invalid file name message. Any other exception
+            ' shows its number and description.
             Select Case Err.Number
                 Case 53
                     MessageBox.Show("Invalid file name !", "Braking Resistor Calculator", MessageBoxButtons.OK,
+                        MessageBoxIcon.Exclamation)
+                Case Else
+                    MessageBox.Show(Err.Number & " " & Err.Description, "Braking Resistor Calculator", MessageBoxButtons.OK,
                         MessageBoxIcon.Exclamation)
             End Select
         End Try

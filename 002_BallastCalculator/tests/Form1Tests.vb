@@ -58,6 +58,11 @@ Public Class Form1Tests
             Assert.Equal({"5.914", "4.984", "56", "0.997", "9.968"}, {f.TxtMotPower.Text, f.TxtElecPower.Text, f.TxtResVal.Text, f.TxtResAvPower.Text, f.TxtResMaxPower.Text})
             Assert.Equal("24.85", f.TxtAverageI.Text)
             Assert.Contains("exceeds the nominal motor current", Assert.Single(answers.Messages))
+            f.TxtTdec.Text = "0"
+            Assert.Equal("", f.TxtLoadPower.Text)
+            f.CmdCalcR.PerformClick()
+            Assert.Equal({"", ""}, {f.TxtResVal.Text, f.TxtResMaxPower.Text})
+            Assert.Single(answers.Messages)
             f.Close()
         End Using
     End Sub
