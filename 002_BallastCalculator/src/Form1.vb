@@ -165,9 +165,9 @@ Partial Class Form1
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             '++ this restore the main form (here !!!..text) and then set the focus on it
-            Dim RelFile As String = "AppRelease.txt"
-            ' The path is relative, so it resolves against the process's current working
-            ' directory. If the file cannot be read, ReadAllText throws, control jumps to the
+            Dim RelFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppRelease.txt")
+            ' The path is built from the application's own folder, so it does not depend on the
+            ' current working directory. If the file cannot be read, ReadAllText throws, control jumps to the
             ' Catch, and the Dispose call below is not reached.
             Dim RelElem As String = File.ReadAllText(RelFile)
             ' With a null class name, FindWindow matches any top-level window whose title equals

@@ -25,6 +25,16 @@ Public Class Form1Tests
             f.Close()
             Assert.Empty(answers.Messages)
         End Using
+        Dim here = Directory.GetCurrentDirectory()
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Try
+            Using answers As New ModalAnswers()
+                Start().Close()
+                Assert.Empty(answers.Messages)
+            End Using
+        Finally
+            Directory.SetCurrentDirectory(here)
+        End Try
     End Sub
 
     <Fact>
