@@ -76,11 +76,14 @@ Partial Friend Class Form1
                 End With
             End Using
         Catch ex As Exception
-            ' Err.Number reflects the caught exception. Only number 53 produces a message; every
-            ' other number leaves the handler without telling the user.
+            FileClose(1)
+            ' Err.Number reflects the caught exception. Number 53 gets an invalid file name message;
+            ' every other number except 32755 shows the exception message.
             If Err.Number = 53 Then
                 ShowMsg("Invalid file name !", "Contoso Engineering motor data comparator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ElseIf Err.Number = 32755 Then
+            Else
+                ShowMsg(ex.Message, "Contoso Engineering motor data comparator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         End Try
     End Sub
@@ -198,11 +201,14 @@ Partial Friend Class Form1
                 End If
             End With
         Catch ex As Exception
-            ' As in the motor export, only error number 53 produces a message; other errors end
-            ' the handler silently.
+            FileClose(1)
+            ' As in the motor export, error number 53 gets an invalid file name message; other
+            ' errors except 32755 show the exception message.
             If Err.Number = 53 Then
                 ShowMsg("Invalid file name !", "Contoso Engineering drive data comparator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ElseIf Err.Number = 32755 Then
+            Else
+                ShowMsg(ex.Message, "Contoso Engineering drive data comparator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         End Try
     End Sub
