@@ -172,8 +172,8 @@ Partial Friend Class Form1
                 Case 5
                     ShowMsg("Empty file!", "Motors list", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
-                ' Number 76 is the Visual Basic code for a path that cannot be found.
-                Case 76
+                ' Numbers 53 and 76 are the Visual Basic codes for a file and a path that cannot be found.
+                Case 53, 76
                     ' The End statement after this message shuts down the whole application at
                     ' once, so nothing else in the form runs.
                     ShowMsg("XML motors & drives list not found. Install before the Motors & Drives libraries for ZALROVEX CONSULTING Dimensioning Tools!", "Motors & drives libraries not installed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -301,7 +301,7 @@ Partial Friend Class Form1
                 Case 5
                     ShowMsg("Empty file!", "Drives list", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
-                Case 76
+                Case 53, 76
                     ' As with motors, End right after this message closes the application.
                     ShowMsg("XML motors & drives list not found. Install before the Motors & Drives libraries for ZALROVEX CONSULTING Dimensioning Tools!", "Motors & drives libraries not installed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     End
