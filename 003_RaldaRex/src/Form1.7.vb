@@ -366,9 +366,11 @@ Partial Friend Class Form1
                 RtfView(RtfMotPerCent, vbCr, Color.DeepPink)
             End If
         Catch ex As Exception
-            ' Any exception, such as a bad index or an unparsable string, ends the method without
-            ' a message. Lines already appended stay in RtfMotPerCent, so the box can hold only
-            ' part of the list.
+            ' Any exception, such as a bad index or an unparsable string, ends the method with
+            ' a message. Lines already appended are cleared from RtfMotPerCent, so the box does
+            ' not hold only part of the list.
+            Me.RtfMotPerCent.Text = ""
+            ShowMsg(Err.Number & " " & Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Err.Clear()
         End Try
     End Sub
