@@ -511,11 +511,11 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub TxtAcc2Jerk_TextChanged(sender As Object, e As EventArgs) Handles TxtAcc2Jerk.TextChanged
-        ' Any non-numeric entry wipes the whole box rather than the last keystroke, so "1.5a"
-        ' becomes empty and Acc2 keeps its last valid value.
+        ' Any non-numeric entry other than a lone leading sign or decimal point wipes the whole
+        ' box rather than the last keystroke, so "1.5a" becomes empty and Acc2 keeps its last valid value.
         If IsNumeric(TxtAcc2Jerk.Text) = True Then
             Acc2 = CDbl(TxtAcc2Jerk.Text)
-        Else
+        ElseIf TxtAcc2Jerk.Text <> "-" AndAlso TxtAcc2Jerk.Text <> "." AndAlso TxtAcc2Jerk.Text <> "-." Then
             TxtAcc2Jerk.Text = ""
         End If
     End Sub
@@ -523,7 +523,7 @@ Partial Friend Class Form1
     Private Sub TxtAcc1Jerk_TextChanged(sender As Object, e As EventArgs) Handles TxtAcc1Jerk.TextChanged
         If IsNumeric(TxtAcc1Jerk.Text) = True Then
             Acc1 = CDbl(TxtAcc1Jerk.Text)
-        Else
+        ElseIf TxtAcc1Jerk.Text <> "-" AndAlso TxtAcc1Jerk.Text <> "." AndAlso TxtAcc1Jerk.Text <> "-." Then
             TxtAcc1Jerk.Text = ""
         End If
     End Sub
@@ -531,7 +531,7 @@ Partial Friend Class Form1
     Private Sub TxtTimeJerk_TextChanged(sender As Object, e As EventArgs) Handles TxtTimeJerk.TextChanged
         If IsNumeric(TxtTimeJerk.Text) = True Then
             DeltaTime = CDbl(TxtTimeJerk.Text)
-        Else
+        ElseIf TxtTimeJerk.Text <> "-" AndAlso TxtTimeJerk.Text <> "." AndAlso TxtTimeJerk.Text <> "-." Then
             TxtTimeJerk.Text = ""
         End If
     End Sub
