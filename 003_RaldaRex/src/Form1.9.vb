@@ -11,9 +11,9 @@ Partial Friend Class Form1
     Private Sub TxtDec_TextChanged(sender As Object, e As EventArgs) Handles TxtDec.TextChanged
         Try
             TxtDec.SelectionStart = Len(TxtDec.Text)
-            ' Only the last character is checked, since typing appends at the caret, which is
-            ' forced to the end above; a lone "-" passes, Val gives 0, and CLng below then throws.
-            If IsNumeric(Microsoft.VisualBasic.Right(TxtDec.Text, 1)) Or Microsoft.VisualBasic.Right(TxtDec.Text, 1) = "-" Then
+            ' The last character must be a digit and the whole text a number; a failing text loses
+            ' its last character until it passes. A lone "-" passes, Val gives 0, and CLng below then throws.
+            If IsNumeric(Microsoft.VisualBasic.Right(TxtDec.Text, 1)) And IsNumeric(TxtDec.Text) Or TxtDec.Text = "-" Then
                 Dim tmpVal As Double
                 tmpVal = Val(TxtDec.Text)
                 ' Val returns a Double, so a typed value beyond the Long range can still be
