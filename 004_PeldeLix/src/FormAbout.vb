@@ -37,8 +37,9 @@ Friend Class FormAbout
     Friend Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
         LblProgBar.Width += 4
 
-        ' The form is hidden rather than closed, so the instance remains.
+        ' The timer stops and the form is hidden rather than closed, so the instance remains.
         If LblProgBar.Width > 400 Then
+            Timer1.Enabled = False
             Hide()
         End If
     End Sub
