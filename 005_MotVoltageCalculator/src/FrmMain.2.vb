@@ -246,7 +246,7 @@ Partial Friend Class FrmMain
         TxtFilter(TxtPole)
         If TxtPole.Text = "" Then TxtPole.Text = "1"
 
-        TxtPole.Text = CStr(CShort(TxtPole.Text))
+        TxtPole.Text = CStr(CShort(Min(Val(TxtPole.Text), Short.MaxValue)))
 
         PolePair = CShort(TxtPole.Text)
 
@@ -258,7 +258,7 @@ Partial Friend Class FrmMain
         ' number is typed.
         TxtFilter(TxtKe)
         If TxtKe.Text = "" Then Exit Sub
-        EMFrad = CDbl(TxtKe.Text)
+        EMFrad = Val(TxtKe.Text)
         ' Example: EMFrad 0.5 gives 0.5 × 104.7198 = 52.36, which is shown rounded to one decimal
         ' as "= 52.4 Vrms/1000 rpm".
         If EMFrad > 0 Then
@@ -287,7 +287,7 @@ Partial Friend Class FrmMain
     Private Sub TxtKeV_TextChanged(eventSender As Object, eventArgs As EventArgs) Handles TxtKeV.TextChanged
         TxtFilter(TxtKeV)
         If TxtKeV.Text = "" Then Exit Sub
-        EMFkRMP = CDbl(TxtKeV.Text)
+        EMFkRMP = Val(TxtKeV.Text)
         ' Rounded to three decimals first. Example: 60 / 104.7198 = 0.57296, which becomes 0.573,
         ' and LblKeV then shows 0.573 × 104.7198 = 60.0.
         Dim tEMFrad As Double = Round(EMFkRMP / KeRad, 3)
@@ -298,7 +298,7 @@ Partial Friend Class FrmMain
     Private Sub TxtRes_TextChanged(eventSender As Object, eventArgs As EventArgs) Handles TxtRes.TextChanged
         TxtFilter(TxtRes)
         If TxtRes.Text = "" Then Exit Sub
-        PhPhR = CDbl(TxtRes.Text)
+        PhPhR = Val(TxtRes.Text)
         VoltageCalculation()
         ShowbtnNewEMF()
     End Sub
@@ -307,7 +307,7 @@ Partial Friend Class FrmMain
         TxtFilter(TxtInd)
         If TxtInd.Text = "" Then Exit Sub
         ' The typed value is divided by 1000 before use, so an entry of 12.5 is stored as 0.0125.
-        PhPhL = CDbl(TxtInd.Text) / 1000
+        PhPhL = Val(TxtInd.Text) / 1000
         VoltageCalculation()
         ShowbtnNewEMF()
     End Sub
@@ -315,7 +315,7 @@ Partial Friend Class FrmMain
     Private Sub TxtIstall_TextChanged(sender As Object, e As EventArgs) Handles TxtIstall.TextChanged
         TxtFilter(TxtIstall)
         If TxtIstall.Text = "" Then Exit Sub
-        IstallMot = CDbl(TxtIstall.Text)
+        IstallMot = Val(TxtIstall.Text)
         VoltageCalculation()
         ShowbtnNewEMF()
     End Sub
@@ -323,7 +323,7 @@ Partial Friend Class FrmMain
     Private Sub TxtImax_TextChanged(sender As Object, e As EventArgs) Handles TxtImax.TextChanged
         TxtFilter(TxtImax)
         If TxtImax.Text = "" Then Exit Sub
-        ImaxMot = CDbl(TxtImax.Text)
+        ImaxMot = Val(TxtImax.Text)
         VoltageCalculation()
         ShowbtnNewEMF()
     End Sub
@@ -331,7 +331,7 @@ Partial Friend Class FrmMain
     Private Sub TxtMstall_TextChanged(sender As Object, e As EventArgs) Handles TxtMstall.TextChanged
         TxtFilter(TxtMstall)
         If TxtMstall.Text = "" Then Exit Sub
-        MotStallTorque = CDbl(TxtMstall.Text)
+        MotStallTorque = Val(TxtMstall.Text)
         VoltageCalculation()
         ShowbtnNewEMF()
     End Sub
@@ -339,7 +339,7 @@ Partial Friend Class FrmMain
     Private Sub TxtMmax_TextChanged(sender As Object, e As EventArgs) Handles TxtMmax.TextChanged
         TxtFilter(TxtMmax)
         If TxtMmax.Text = "" Then Exit Sub
-        MotMaxTorque = CDbl(TxtMmax.Text)
+        MotMaxTorque = Val(TxtMmax.Text)
         VoltageCalculation()
         ShowbtnNewEMF()
     End Sub
@@ -355,7 +355,7 @@ Partial Friend Class FrmMain
     Private Sub TxtTorque_Assignation()
         TxtFilter(TxtTorque)
         If TxtTorque.Text = "" Then Exit Sub
-        AppTorque = CDbl(TxtTorque.Text)
+        AppTorque = Val(TxtTorque.Text)
         VoltageCalculation()
     End Sub
 
@@ -366,7 +366,7 @@ Partial Friend Class FrmMain
     Private Sub TxtSpeed_Assignation()
         TxtFilter(TxtSpeed)
         If TxtSpeed.Text = "" Then Exit Sub
-        AppSpeed = CDbl(TxtSpeed.Text)
+        AppSpeed = Val(TxtSpeed.Text)
 
         VoltageCalculation()
     End Sub

@@ -181,13 +181,16 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
-    Public Sub EmptiedBoxesAreAccepted()
+    Public Sub EmptiedBoxesAndALoneDotAreAccepted()
         Using answers As New ModalAnswers()
             Dim f = StartWithMotor()
             For Each box In {f.TxtRes, f.TxtInd, f.TxtKe, f.TxtKeV, f.TxtIstall, f.TxtImax, f.TxtMstall, f.TxtMmax, f.TxtTorque, f.TxtSpeed}
+                box.Text = "."
                 box.Text = ""
                 Assert.Equal("", box.Text)
             Next
+            f.TxtPole.Text = "."
+            Assert.Equal("0", f.TxtPole.Text)
             f.TxtPole.Text = ""
             Assert.Equal("1", f.TxtPole.Text)
             Assert.Empty(answers.Messages)
