@@ -181,14 +181,15 @@ Partial Friend Class FrmMain
             End If
         Catch ex As Exception
             ' The error cases are chosen by Err.Number, which the Catch fills in: 53 shows the
-            ' invalid file name warning, 32755 is ignored as a cancel, and any other error is
-            ' swallowed without a message.
+            ' invalid file name warning, 32755 is ignored as a cancel, and any other error shows
+            ' its message.
             Select Case Err.Number
                 Case 53
                     MessageBox.Show("Invalid file name !", "Advanced AC Motor Voltage Calculator", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Case 32755
                     ' Choose No or Cancel; do nothing
                 Case Else
+                    MessageBox.Show(ex.Message, "Calculation file", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Select
         End Try
     End Sub
@@ -216,12 +217,12 @@ Partial Friend Class FrmMain
                 OpenFileDialog1.ShowDialog()
                 If Len(OpenFileDialog1.FileName) = 0 Then Exit Sub
 
-                ' EraseAll runs only once a file name is chosen, so the existing project is
-                ' cleared only when a new one is about to be read.
-                EraseAll()
-
+                ' EraseAll runs only once the chosen file has loaded as XML, so the existing
+                ' project is cleared only when a new one is about to be read.
                 Doc = New XmlDocument
                 Doc.Load(OpenFileDialog1.FileName)
+
+                EraseAll()
 
                 Using DataList As XmlNodeList = Doc.DocumentElement.GetElementsByTagName("DataSet")
 

@@ -218,7 +218,7 @@ Public Class FrmMainTests
             Dim f = StartWithMotor()
             f.MnuLoadXML.PerformClick()
             Assert.Single(answers.Messages)
-            Assert.Equal("0", f.TxtRes.Text)
+            Assert.Equal("6.2", f.TxtRes.Text)
             f.Close()
         End Using
     End Sub
