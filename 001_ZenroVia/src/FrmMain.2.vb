@@ -128,11 +128,11 @@ Partial Friend Class FrmMain
 
     ''' <summary>
     ''' Brings the suite's launcher to the front when this window closes. The launcher is found by
-    ''' its exact caption, read from AppRelease.txt in the current working directory.
+    ''' its exact caption, read from AppRelease.txt in the program's own folder.
     ''' </summary>
     Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
-            Dim WindowCaption As String = System.IO.File.ReadAllText("AppRelease.txt")
+            Dim WindowCaption As String = System.IO.File.ReadAllText(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppRelease.txt"))
             ' FindWindow with no class name matches any top-level window whose title equals the
             ' whole file text. Trailing spaces or a newline in the file would prevent a match.
             Dim hWnd As IntPtr = FindWindow(Nothing, WindowCaption)

@@ -57,15 +57,15 @@ Partial Class Form1
 
     ''' <summary>
     ''' When the form closes, brings another top-level window to the front, matched by its title,
-    ''' and then releases this form. The title is the full content of AppRelease.txt, read as a
-    ''' relative path and so resolved against the process's current directory, and FindWindow needs
-    ''' an exact match with a window's caption since no class name is given.
+    ''' and then releases this form. The title is the full content of AppRelease.txt, read from the
+    ''' program's own folder, and FindWindow needs an exact match with a window's caption since no
+    ''' class name is given.
     ''' </summary>
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         Try
             ' Étape 1 : Lire l'emplacement de l'application à partir d'un fichier texte
-            Dim cheminAppFocus As String = IO.File.ReadAllText("AppRelease.txt")
+            Dim cheminAppFocus As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppRelease.txt"))
 
             ' Étape 2 : Rechercher la fenêtre de l'application existante par son titre
             Dim hWnd As IntPtr = FindWindow(Nothing, cheminAppFocus)

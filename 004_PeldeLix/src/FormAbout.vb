@@ -15,9 +15,9 @@ Friend Class FormAbout
         Me.Text = "About ZALROVEX Sizing Tools Suite 1.0"
 
         Try
-            ' The relative path resolves against the current working directory. If the read fails,
-            ' the notes box stays empty and the window still opens.
-            TxtInfo.Text = System.IO.File.ReadAllText("Versions.txt")
+            ' The file is read from the program's own folder. If the read fails, the notes box
+            ' stays empty and the window still opens.
+            TxtInfo.Text = System.IO.File.ReadAllText(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Versions.txt"))
             Me.TopMost = True
         Catch ex As Exception
             Err.Clear()

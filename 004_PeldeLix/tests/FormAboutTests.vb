@@ -20,18 +20,24 @@ Public Class FormAboutTests
     End Sub
 
     <Fact>
-    Public Sub WithoutVersionsFileTheWindowStillOpensEmpty()
+    Public Sub NotesComeFromTheProgramFolderOrStayEmpty()
         Dim here = Directory.GetCurrentDirectory()
-        Dim empty = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "about-" & Guid.NewGuid().ToString("N")))
-        Directory.SetCurrentDirectory(empty.FullName)
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Try
+            Dim f = OpenAbout()
+            Assert.Equal(File.ReadAllText(Path.Combine(here, "Versions.txt")), f.TxtInfo.Text)
+            f.Close()
+        Finally
+            Directory.SetCurrentDirectory(here)
+        End Try
+        File.Move("Versions.txt", "Versions.txt.away")
         Try
             Dim f = OpenAbout()
             Assert.True(f.Visible)
             Assert.Equal("", f.TxtInfo.Text)
             f.Close()
         Finally
-            Directory.SetCurrentDirectory(here)
-            empty.Delete()
+            File.Move("Versions.txt.away", "Versions.txt")
         End Try
     End Sub
 

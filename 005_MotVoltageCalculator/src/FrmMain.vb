@@ -143,9 +143,9 @@ Partial Friend Class FrmMain
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             Dim AppRelease As String
-            ' The relative path is resolved against the process working directory, not the
-            ' executable folder. A missing file throws, and the Catch reports it.
-            AppRelease = File.ReadAllText("AppRelease.txt")
+            ' The file is read from the program's own folder, whatever the working directory.
+            ' A missing file throws, and the Catch reports it.
+            AppRelease = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppRelease.txt"))
             ' FindWindow matches the whole title text exactly, including any trailing line break
             ' in the file. IntPtr.Zero means no window has that title, so nothing is restored.
             Dim handle As IntPtr = FindWindow(Nothing, AppRelease)
