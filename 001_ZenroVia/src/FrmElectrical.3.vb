@@ -202,13 +202,13 @@ Partial Friend Class FrmElectrical
 			CmbDrvXML.SelectedIndex = 0
 			
 		Catch ex As Exception
-			' Error number 5 is reported as an empty file and number 76 as missing libraries. Both
+			' Error number 5 is reported as an empty file and numbers 53 and 76 as missing libraries. Both
 			' leave without the generic message.
 			Select Case Err.Number
 				Case 5
 					MessageBox.Show("Empty file!", "Motors & drives list", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 					Exit Sub
-				Case 76
+				Case 53, 76
 					MessageBox.Show("XML motors & drives list not found. Install before the Motors & Drives libraries for ZALROVEX CONSULTING Dimensioning Tools to use directly ZALROVEX CONSULTING motors & drives data.", "Motors & drives libraries not installed", MessageBoxButtons.OK, MessageBoxIcon.Information)
 					Exit Sub
 			End Select

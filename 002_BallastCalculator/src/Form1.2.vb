@@ -238,7 +238,7 @@ Partial Friend Class Form1
                     Exit Sub
                 ' Setting XMLack here makes InitForm and the end of this method skip the combo
                 ' resets from then on.
-                Case 76
+                Case 53, 76
                     MessageBox.Show("XML motors & drives list not found. Install before the Motors & Drives libraries for ZALROVEX CONSULTING Dimensioning Tools to use directly ZALROVEX CONSULTING motors & drives data.", "Motors & drives list not installed", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     XMLack = True
                     Exit Sub

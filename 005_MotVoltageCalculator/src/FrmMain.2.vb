@@ -107,7 +107,7 @@ Partial Friend Class FrmMain
                 Case 5 '--------------------------- File empty
                     MessageBox.Show("Empty file!", "Motors", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
-                Case 76
+                Case 53, 76
                     MessageBox.Show("XML motors & drives list not found. Install before the Motors & Drives libraries for ZALROVEX CONSULTING Dimensioning Tools to use directly ZALROVEX CONSULTING motors & drives data.", "Motors & drives libraries not installed", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 Case Else
