@@ -673,7 +673,7 @@ Partial Friend Class FrmMain
         Try
 
             ' Start a PDF file
-            Using foo As Process = Process.Start(My.Application.Info.DirectoryPath & HelpFile)
+            Using helpViewer As Process = Process.Start(My.Application.Info.DirectoryPath & HelpFile)
             End Using
 
         Catch exc As Exception

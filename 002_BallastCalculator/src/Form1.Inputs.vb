@@ -73,17 +73,17 @@ Partial Friend Class Form1
         Try
             ' The combo is cleared first so that a reload does not append duplicate entries.
             CmbMotXML.Items.Clear()
-            Dim mydoc As XmlDocument = New XmlDocument()
+            Dim motorDoc As XmlDocument = New XmlDocument()
             ' With no resolver, the parser does not fetch external DTDs or entities referenced by
             ' the catalogue file.
-            mydoc.XmlResolver = Nothing
+            motorDoc.XmlResolver = Nothing
             ' The catalogue is read from a fixed file under the machine-wide common application
             ' data folder. Any load or parse failure jumps to the Catch below.
-            mydoc.Load(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) + "\ZalrovexDimToolsSuite10\XmlMotorList.xml")
+            motorDoc.Load(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) + "\ZalrovexDimToolsSuite10\XmlMotorList.xml")
             ' GetElementsByTagName collects every MotorDataSet element under the root in document
             ' order. That order becomes the index shared by all the motor arrays and the combo
             ' items.
-            Using root As XmlNodeList = mydoc.DocumentElement.GetElementsByTagName("MotorDataSet")
+            Using root As XmlNodeList = motorDoc.DocumentElement.GetElementsByTagName("MotorDataSet")
                 Dim nodeTO As XmlNode
                 Dim count As Integer = root.Count
                 For Each nodeTO In root
@@ -166,10 +166,10 @@ Partial Friend Class Form1
             ' the arrays from the DriveDataSet count, then fill slot l and the combo in document
             ' order.
             CmbDrvXML.Items.Clear()
-            Dim anotherdoc As XmlDocument = New XmlDocument()
-            anotherdoc.XmlResolver = Nothing
-            anotherdoc.Load(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) + "\ZalrovexDimToolsSuite10\XmlDriveList.xml")
-            Using root As XmlNodeList = anotherdoc.DocumentElement.GetElementsByTagName("DriveDataSet")
+            Dim driveDoc As XmlDocument = New XmlDocument()
+            driveDoc.XmlResolver = Nothing
+            driveDoc.Load(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) + "\ZalrovexDimToolsSuite10\XmlDriveList.xml")
+            Using root As XmlNodeList = driveDoc.DocumentElement.GetElementsByTagName("DriveDataSet")
                 Dim nodeTO As XmlNode
                 Dim count As Integer = root.Count
                 For Each nodeTO In root

@@ -297,7 +297,7 @@ Partial Friend Class Form1
         End If
     End Sub
     'Efface 
-    Private Sub BntReacClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BntReacClear.Click
+    Private Sub BntReacClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReacClear.Click
         ' ClrReactorData runs first, then RbtnLine is checked. The calculator therefore restarts
         ' with the line reactor option selected.
         ClrReactorData()

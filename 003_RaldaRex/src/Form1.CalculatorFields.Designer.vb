@@ -6,7 +6,7 @@ Partial Class Form1
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox10 As GroupBox
     Friend WithEvents PictBoxLoad As PictureBox
-    Friend WithEvents BntReacClear As Button
+    Friend WithEvents BtnReacClear As Button
     Friend WithEvents TxtMotFrequency As TextBox
     Friend WithEvents BtnReacHelp As Button
     Friend WithEvents LblReac07 As Label

@@ -433,7 +433,7 @@ Partial Friend Class Form1
     ''' Runs on double-click and copies EMFrad back into TxtEMFrad, whose handler then recomputes
     ''' the speed text, KtMot and both constants.
     ''' </summary>
-    Private Sub TxtEMFspd_Enter(sender As Object, e As EventArgs) Handles TxtEMFspd.MouseDoubleClick
+    Private Sub TxtEMFspd_MouseDoubleClick(sender As Object, e As EventArgs) Handles TxtEMFspd.MouseDoubleClick
         Try
             TxtEMFrad.Text = EMFrad
         Catch ex As Exception

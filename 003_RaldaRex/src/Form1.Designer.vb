@@ -42,7 +42,7 @@ Partial Class Form1
         Me.GroupBox10 = New System.Windows.Forms.GroupBox()
         Me.BtnReacCopy = New System.Windows.Forms.Button()
         Me.PictBoxLoad = New System.Windows.Forms.PictureBox()
-        Me.BntReacClear = New System.Windows.Forms.Button()
+        Me.BtnReacClear = New System.Windows.Forms.Button()
         Me.TxtMotFrequency = New System.Windows.Forms.TextBox()
         Me.BtnReacHelp = New System.Windows.Forms.Button()
         Me.LblReac07 = New System.Windows.Forms.Label()
@@ -542,7 +542,7 @@ Partial Class Form1
         Me.GroupBox10.BackColor = System.Drawing.Color.FromArgb(CType(CType(15, Byte), Integer), CType(CType(43, Byte), Integer), CType(CType(72, Byte), Integer))
         Me.GroupBox10.Controls.Add(Me.BtnReacCopy)
         Me.GroupBox10.Controls.Add(Me.PictBoxLoad)
-        Me.GroupBox10.Controls.Add(Me.BntReacClear)
+        Me.GroupBox10.Controls.Add(Me.BtnReacClear)
         Me.GroupBox10.Controls.Add(Me.TxtMotFrequency)
         Me.GroupBox10.Controls.Add(Me.BtnReacHelp)
         Me.GroupBox10.Controls.Add(Me.LblReac07)
@@ -600,18 +600,18 @@ Partial Class Form1
         Me.PictBoxLoad.TabStop = False
         Me.PictBoxLoad.Visible = False
         '
-        'BntReacClear
+        'BtnReacClear
         '
-        Me.BntReacClear.BackColor = System.Drawing.Color.FromArgb(CType(CType(15, Byte), Integer), CType(CType(43, Byte), Integer), CType(CType(72, Byte), Integer))
-        Me.BntReacClear.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.BntReacClear.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BntReacClear.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.BntReacClear.Location = New System.Drawing.Point(378, 300)
-        Me.BntReacClear.Name = "BntReacClear"
-        Me.BntReacClear.Size = New System.Drawing.Size(60, 23)
-        Me.BntReacClear.TabIndex = 73
-        Me.BntReacClear.Text = "Clear"
-        Me.BntReacClear.UseVisualStyleBackColor = False
+        Me.BtnReacClear.BackColor = System.Drawing.Color.FromArgb(CType(CType(15, Byte), Integer), CType(CType(43, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me.BtnReacClear.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnReacClear.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnReacClear.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.BtnReacClear.Location = New System.Drawing.Point(378, 300)
+        Me.BtnReacClear.Name = "BtnReacClear"
+        Me.BtnReacClear.Size = New System.Drawing.Size(60, 23)
+        Me.BtnReacClear.TabIndex = 73
+        Me.BtnReacClear.Text = "Clear"
+        Me.BtnReacClear.UseVisualStyleBackColor = False
         '
         'TxtMotFrequency
         '

@@ -65,10 +65,10 @@ Partial Class Form1
 
         Try
             ' Étape 1 : Lire l'emplacement de l'application à partir d'un fichier texte
-            Dim cheminAppFocus As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppRelease.txt"))
+            Dim windowCaption As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppRelease.txt"))
 
             ' Étape 2 : Rechercher la fenêtre de l'application existante par son titre
-            Dim hWnd As IntPtr = FindWindow(Nothing, cheminAppFocus)
+            Dim hWnd As IntPtr = FindWindow(Nothing, windowCaption)
 
             ' FindWindow returns IntPtr.Zero when no window has that title; the restore and
             ' foreground calls are then skipped and closing goes on.

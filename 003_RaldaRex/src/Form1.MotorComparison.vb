@@ -12,18 +12,17 @@ Partial Friend Class Form1
     ''' </summary>
     Private Sub MotPerCent()
         Try
-            ' The flange values are divided here, although the result is stored as totalInertia.
-            ' For example, flange 100 for motor 2 over 80 for motor 1 gives 1.25, which is shown
-            ' as "1.25 x motor 1".
-            Dim totalInertia = Math.Round((CDbl(Me.MotFlangeVar(Me.CmbMotXML2.SelectedIndex)) / CDbl(Me.MotFlangeVar(Me.CmbMotXML1.SelectedIndex))), 2)
-            Dim totalInertiap = ""
+            ' The flange ratio: for example, flange 100 for motor 2 over 80 for motor 1 gives 1.25,
+            ' which is shown as "1.25 x motor 1".
+            Dim totalFlange = Math.Round((CDbl(Me.MotFlangeVar(Me.CmbMotXML2.SelectedIndex)) / CDbl(Me.MotFlangeVar(Me.CmbMotXML1.SelectedIndex))), 2)
+            Dim totalFlangep = ""
             ' The equality test runs on the rounded value, so ratios from 0.995 up to about 1.005
             ' count as equal. For example, 1.004 rounds to 1.00 and is hidden, while 1.006 rounds
             ' to 1.01 and is shown.
-            If totalInertia = 1 Then
-                totalInertiap = "EQU"
+            If totalFlange = 1 Then
+                totalFlangep = "EQU"
             Else
-                totalInertiap = " x motor 1"
+                totalFlangep = " x motor 1"
             End If
             Dim totalLenght = Math.Round((CDbl(Me.MotLenghtVar(Me.CmbMotXML2.SelectedIndex)) / CDbl(Me.MotLenghtVar(Me.CmbMotXML1.SelectedIndex))), 2)
             Dim totalLenghtp = ""
@@ -43,12 +42,12 @@ Partial Friend Class Form1
                 totalLenghtBRp = " x motor 1"
             End If
             'Principali      
-            Dim totalInotia = Math.Round((CDbl(Me.MotInertiaVar(Me.CmbMotXML2.SelectedIndex)) / CDbl(Me.MotInertiaVar(Me.CmbMotXML1.SelectedIndex))), 2)
-            Dim totalInotiap = ""
-            If totalInotia = 1 Then
-                totalInotiap = "EQU"
+            Dim totalInertia = Math.Round((CDbl(Me.MotInertiaVar(Me.CmbMotXML2.SelectedIndex)) / CDbl(Me.MotInertiaVar(Me.CmbMotXML1.SelectedIndex))), 2)
+            Dim totalInertiap = ""
+            If totalInertia = 1 Then
+                totalInertiap = "EQU"
             Else
-                totalInotiap = " x motor 1"
+                totalInertiap = " x motor 1"
             End If
 
             ' This ratio and the ones below follow the same pattern as the ones above. Because the
@@ -219,8 +218,8 @@ Partial Friend Class Form1
             ' keeps the row order fixed: flange, length, braked length, inertia, power, speeds,
             ' voltages, EMF, E_alpha, KT, torques, currents, poles, resistance, inductance, then
             ' the two time constants.
-            If totalInertiap <> "EQU" Then
-                RtfView(RtfMotPerCent, totalInertia & totalInertiap & vbCr, Color.Salmon)
+            If totalFlangep <> "EQU" Then
+                RtfView(RtfMotPerCent, totalFlange & totalFlangep & vbCr, Color.Salmon)
             Else
                 RtfView(RtfMotPerCent, vbCr, Color.Salmon)
             End If
@@ -243,8 +242,8 @@ Partial Friend Class Form1
                 RtfView(RtfMotPerCent, vbCr, Color.Salmon)
             End If
 
-            If totalInotiap <> "EQU" Then
-                RtfView(RtfMotPerCent, totalInotia & totalInotiap & vbCr, Color.Salmon)
+            If totalInertiap <> "EQU" Then
+                RtfView(RtfMotPerCent, totalInertia & totalInertiap & vbCr, Color.Salmon)
             Else
                 RtfView(RtfMotPerCent, vbCr, Color.Salmon)
             End If

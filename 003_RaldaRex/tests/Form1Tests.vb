@@ -100,7 +100,7 @@ Public Class Form1Tests
             f.TxtVac.Text = "400" : f.TxtIac.Text = "10" : f.TxtMotSpeed.Text = "750" : f.TxtPpole.Text = "4"
             Assert.Equal("50", f.TxtMotFrequency.Text)
             Assert.Equal("2.94", f.TxtInduct.Text)
-            f.BntReacClear.PerformClick()
+            f.BtnReacClear.PerformClick()
             Assert.True(f.RbtnLine.Checked)
             Assert.Equal({"", ""}, {f.TxtVac.Text, f.TxtInduct.Text})
             f.BtnReacHelp.PerformClick()

@@ -48,26 +48,26 @@ Friend Class FrmData
         Try
             '-------- clear window
             RtfMotorData.Text = ""
-            RTFWiew("Motor manufacturer    : " + FrmMain.MotSupplier(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
-            RTFWiew("Motor type            : " + FrmMain.MotTypeVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
+            RtfView("Motor manufacturer    : " + FrmMain.MotSupplier(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
+            RtfView("Motor type            : " + FrmMain.MotTypeVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
             ' Scaled for the kgcm2 label, e.g. 0.00012 becomes 1.2.
-            RTFWiew("Rotor inertia  [kgcm2]: " + CStr(FrmMain.MotInertiaVar(FrmMain.CmbMotXML.SelectedIndex) * 10000) + Chr(13), Color.White)
-            RTFWiew("Nominal power     [kW]: " + FrmMain.MotPowerVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
-            RTFWiew("Nominal speed    [rpm]: " + FrmMain.MotNomSpeedVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.SkyBlue)
-            RTFWiew("Maximal speed    [rpm]: " + FrmMain.MotMaxSpeedVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.SkyBlue)
+            RtfView("Rotor inertia  [kgcm2]: " + CStr(FrmMain.MotInertiaVar(FrmMain.CmbMotXML.SelectedIndex) * 10000) + Chr(13), Color.White)
+            RtfView("Nominal power     [kW]: " + FrmMain.MotPowerVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
+            RtfView("Nominal speed    [rpm]: " + FrmMain.MotNomSpeedVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.SkyBlue)
+            RtfView("Maximal speed    [rpm]: " + FrmMain.MotMaxSpeedVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.SkyBlue)
             ' Rounded to three decimals, e.g. 0.45678 shows as 0.457.
-            RTFWiew("EMF constant [V/rad/s]: " + CStr(Math.Round(CDbl(FrmMain.MotEMFVar(FrmMain.CmbMotXML.SelectedIndex)), 3)) + Chr(13), Color.Violet)
-            RTFWiew("Torque constant [Nm/A]: " + FrmMain.MotKTVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.Violet)
-            RTFWiew("Stall torque      [Nm]: " + FrmMain.MotStallTorqueVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.PaleGreen)
-            RTFWiew("Nominal torque    [Nm]: " + FrmMain.MotNomTorqueVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.PaleGreen)
-            RTFWiew("Maximal torque    [Nm]: " + FrmMain.MotMaxTorqueVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.PaleGreen)
-            RTFWiew("Stall current   [Arms]: " + FrmMain.MotIstallVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.Orange)
-            RTFWiew("Nominal current [Arms]: " + FrmMain.MotInomVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.Orange)
-            RTFWiew("Maximal current [Arms]: " + FrmMain.MotImaxVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.Orange)
-            RTFWiew("Pole pairs            : " + FrmMain.MotPoleVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
-            RTFWiew("Ph/ph resistance [Ohm]: " + FrmMain.MotResVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
+            RtfView("EMF constant [V/rad/s]: " + CStr(Math.Round(CDbl(FrmMain.MotEMFVar(FrmMain.CmbMotXML.SelectedIndex)), 3)) + Chr(13), Color.Violet)
+            RtfView("Torque constant [Nm/A]: " + FrmMain.MotKTVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.Violet)
+            RtfView("Stall torque      [Nm]: " + FrmMain.MotStallTorqueVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.PaleGreen)
+            RtfView("Nominal torque    [Nm]: " + FrmMain.MotNomTorqueVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.PaleGreen)
+            RtfView("Maximal torque    [Nm]: " + FrmMain.MotMaxTorqueVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.PaleGreen)
+            RtfView("Stall current   [Arms]: " + FrmMain.MotIstallVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.Orange)
+            RtfView("Nominal current [Arms]: " + FrmMain.MotInomVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.Orange)
+            RtfView("Maximal current [Arms]: " + FrmMain.MotImaxVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.Orange)
+            RtfView("Pole pairs            : " + FrmMain.MotPoleVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
+            RtfView("Ph/ph resistance [Ohm]: " + FrmMain.MotResVar(FrmMain.CmbMotXML.SelectedIndex) + Chr(13), Color.White)
             ' Scaled for the mH label, e.g. 0.0125 becomes 12.5.
-            RTFWiew("Ph/ph inductance  [mH]: " + CStr(FrmMain.MotIndVar(FrmMain.CmbMotXML.SelectedIndex) * 1000) + Chr(13), Color.White)
+            RtfView("Ph/ph inductance  [mH]: " + CStr(FrmMain.MotIndVar(FrmMain.CmbMotXML.SelectedIndex) * 1000) + Chr(13), Color.White)
         Catch ex As Exception
             ' A bad index or value stops the listing silently, leaving the lines already written.
             Err.Clear()
@@ -78,7 +78,7 @@ Friend Class FrmData
     ''' Appends one piece of text at the end of the box in the given colour, after reworking
     ''' backspaces and line breaks.
     ''' </summary>
-    Private Sub RTFWiew(ByRef ViewScreen As Object, ByRef TxtColor As Color)
+    Private Sub RtfView(ByRef ViewScreen As Object, ByRef TxtColor As Color)
         Try
             Dim valueLen As Integer
             Dim newlinepos As Short

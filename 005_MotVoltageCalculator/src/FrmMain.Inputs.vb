@@ -402,14 +402,14 @@ Partial Friend Class FrmMain
 
 #End Region
 #Region "Applied Current Field"
-    Private Sub Label18_MouseHover(sender As Object, e As EventArgs) Handles LblCurrFact.MouseHover
+    Private Sub LblCurrFact_MouseHover(sender As Object, e As EventArgs) Handles LblCurrFact.MouseHover
         ' The tooltip text is set again on every hover. The label turns green until the mouse
         ' leaves, when MouseLeave restores the window colour.
         ToolTip1.SetToolTip(LblCurrFact, "Requiered motor current calculation:" & Chr(13) & " - constant speed = Iapp / Inom motor" & Chr(13) & " - acceleration = Iapp / Imax motor ")
         LblCurrFact.BackColor = Color.PaleGreen
     End Sub
 
-    Private Sub Label18_MouseLeave(sender As Object, e As EventArgs) Handles LblCurrFact.MouseLeave
+    Private Sub LblCurrFact_MouseLeave(sender As Object, e As EventArgs) Handles LblCurrFact.MouseLeave
         LblCurrFact.BackColor = SystemColors.Window
     End Sub
 
