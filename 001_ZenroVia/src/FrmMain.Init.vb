@@ -140,7 +140,7 @@ Partial Friend Class FrmMain
             If hWnd <> IntPtr.Zero Then
                 ' The window is first shown with ShowWindow, then SetForegroundWindow gives it
                 ' focus.
-                ShowWindow(hWnd, 9)
+                ShowWindow(hWnd, SW_RESTORE)
                 SetForegroundWindow(hWnd)
             End If
             'Set focus on MDI Parent Form, to use with dynamic PLC linking

@@ -74,7 +74,7 @@ Partial Class Form1
             ' foreground calls are then skipped and closing goes on.
             If hWnd <> IntPtr.Zero Then
                 ' Si la fenêtre est trouvée, la restaurer si elle est minimisée et la mettre au premier plan
-                ShowWindow(hWnd, 9)
+                ShowWindow(hWnd, SW_RESTORE)
                 SetForegroundWindow(hWnd)
             End If
 
