@@ -294,11 +294,10 @@ Partial Friend Class FrmMain
             MathElectricalData()
 
         Catch exp As Exception
-            Dim Message As Integer = Err.Number
             ' Error 13 is the Visual Basic type-mismatch error, raised when a field's content does
             ' not fit its target. That case unloads the forms as well as closing the file; any
             ' other error only reports its message and closes the file.
-            Select Case Message
+            Select Case Err.Number
                 Case 13
                     MessageBox.Show("Defect or uncompatible file." & Chr(13) & Chr(10) _
                                     & "Reopen the programm.", "Error", _

@@ -409,8 +409,7 @@ Partial Friend Class Form1
                                 Dim headerElem As XmlElement = XMLdoc.CreateElement("Header")
                                 newElem.AppendChild(headerElem)
                                 Dim subElem As XmlElement = XMLdoc.CreateElement("Author")
-                                Dim str2 = "EXAMPLE ENGINEERING"
-                                subElem.InnerText = str2
+                                subElem.InnerText = "EXAMPLE ENGINEERING"
                                 headerElem.AppendChild(subElem)
                                 subElem = XMLdoc.CreateElement("Date")
                                 ' Local date and time joined as text in the current culture's
@@ -418,8 +417,7 @@ Partial Friend Class Form1
                                 subElem.InnerText = Date.Today & " " & TimeOfDay
                                 headerElem.AppendChild(subElem)
                                 subElem = XMLdoc.CreateElement("FileVersion")
-                                Dim str3 = "1.0"
-                                subElem.InnerText = str3
+                                subElem.InnerText = "1.0"
                                 headerElem.AppendChild(subElem)
                                 Dim dataElem As XmlElement = XMLdoc.CreateElement("DataSet")
                                 newElem.AppendChild(dataElem)

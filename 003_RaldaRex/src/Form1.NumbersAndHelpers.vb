@@ -32,8 +32,8 @@ Partial Friend Class Form1
                 ' Hex of a negative Long gives its 64-bit two's complement, e.g. -1 gives
                 ' FFFFFFFFFFFFFFFF, so TxtDecU shows the same bits read unsigned,
                 ' 18446744073709551615, and TxtBin shows 64 ones.
-                TxtHex.Text = Hex(CLng(TxtDec.Text)).ToString()
-                TxtBin.Text = Convert.ToString(CLng(TxtDec.Text), 2).ToString
+                TxtHex.Text = Hex(CLng(TxtDec.Text))
+                TxtBin.Text = Convert.ToString(CLng(TxtDec.Text), 2)
                 TxtDecU.Text = Convert.ToUInt64(TxtHex.Text, 16).ToString  'My accepted format
             Else
                 TxtDecU.Text = ""
@@ -75,7 +75,7 @@ Partial Friend Class Form1
                 ' FFFFFFFFFFFFFFFF becomes -1 here; a 17th digit overflows and lands in the
                 ' message box below.
                 TxtDec.Text = Convert.ToInt64(TxtHex.Text, 16).ToString()
-                TxtBin.Text = Convert.ToString(CLng(TxtDec.Text), 2).ToString
+                TxtBin.Text = Convert.ToString(CLng(TxtDec.Text), 2)
                 TxtDecU.Text = Convert.ToUInt64(TxtHex.Text, 16).ToString  'My accepted format
             Else
                 TxtDecU.Text = ""
@@ -116,7 +116,7 @@ Partial Friend Class Form1
                 ' A 64-digit value starting with 1 reads as negative, e.g. 64 ones gives -1 here
                 ' and FFFFFFFFFFFFFFFF in the hex box.
                 TxtDec.Text = Convert.ToInt64(TxtBin.Text, 2).ToString()
-                TxtHex.Text = Hex(Convert.ToInt64(TxtBin.Text, 2)).ToString()
+                TxtHex.Text = Hex(Convert.ToInt64(TxtBin.Text, 2))
                 TxtDecU.Text = Convert.ToUInt64(TxtHex.Text, 16).ToString  'My accepted format
             Else
                 TxtDecU.Text = ""
